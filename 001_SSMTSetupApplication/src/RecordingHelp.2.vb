@@ -1,0 +1,4 @@
+Partial Public Class RecordingHelp
+    Inherits System.Windows.Forms.Form
+
+End Class

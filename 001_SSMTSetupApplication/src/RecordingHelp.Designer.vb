@@ -1,0 +1,67 @@
+Partial Class RecordingHelp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label_XP3 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPNext3 As System.Windows.Forms.Button
+    Friend WithEvents Button_XPBack3 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPNext3 As System.Windows.Forms.Label
+    Friend WithEvents Label_XPBack3 As System.Windows.Forms.Label
+    Friend WithEvents Button_XP4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XP4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPNext4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPNext4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPBack4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPBack4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XP5 As System.Windows.Forms.Button
+    Friend WithEvents Button_XPNext5 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPNext5 As System.Windows.Forms.Label
+    Friend WithEvents Label_XP5 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPBack5 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPBack5 As System.Windows.Forms.Label
+    Friend WithEvents Button_XP6 As System.Windows.Forms.Button
+    Friend WithEvents Button_XPNext6 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPNext6 As System.Windows.Forms.Label
+    Friend WithEvents Label_XP6 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPGoStart As System.Windows.Forms.Button
+    Friend WithEvents Label_XPGoStart As System.Windows.Forms.Label
+    Friend WithEvents Button_XP7 As System.Windows.Forms.Button
+    Friend WithEvents Label_XP7 As System.Windows.Forms.Label
+    Friend WithEvents Button_XPNext7 As System.Windows.Forms.Button
+    Friend WithEvents Label_XPNext7 As System.Windows.Forms.Label
+    Friend WithEvents Panel_XPHelp1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_XPHelp2 As System.Windows.Forms.Panel
+    Friend WithEvents Label_XR1 As System.Windows.Forms.Label
+    Friend WithEvents Label_XRNext7 As System.Windows.Forms.Label
+    Friend WithEvents Button_XR1 As System.Windows.Forms.Button
+    Friend WithEvents Button_XRNext7 As System.Windows.Forms.Button
+    Friend WithEvents Label_XR7 As System.Windows.Forms.Label
+    Friend WithEvents Button_XR7 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRGoStart As System.Windows.Forms.Label
+    Friend WithEvents Button_XRGoStart As System.Windows.Forms.Button
+    Friend WithEvents Label_XR6 As System.Windows.Forms.Label
+    Friend WithEvents Label_XRNext6 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRNext6 As System.Windows.Forms.Button
+    Friend WithEvents Button_XR6 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRBack5 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRBack5 As System.Windows.Forms.Button
+    Friend WithEvents Label_XR5 As System.Windows.Forms.Label
+    Friend WithEvents Label_XRNext5 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRNext5 As System.Windows.Forms.Button
+    Friend WithEvents Button_XR5 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRBack4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRBack4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRNext4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRNext4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XR4 As System.Windows.Forms.Label
+    Friend WithEvents Button_XR4 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRBack3 As System.Windows.Forms.Label
+    Friend WithEvents Label_XRNext3 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRBack3 As System.Windows.Forms.Button
+    Friend WithEvents Button_XRNext3 As System.Windows.Forms.Button
+    Friend WithEvents Label_XR3 As System.Windows.Forms.Label
+    Friend WithEvents Label_XRBack2 As System.Windows.Forms.Label
+    Friend WithEvents Button_XRBack2 As System.Windows.Forms.Button
+    Friend WithEvents Button_XR3 As System.Windows.Forms.Button
+    Friend WithEvents Label_XRBack1 As System.Windows.Forms.Label
+
+End Class
