@@ -79,6 +79,18 @@ Public Class Link_Monitor
 
 #Region " ----- Update Form Functions ----- "
 
+    ''' <summary>
+    ''' The status "message;count" that TimerUpdate reads from the caption.
+    ''' </summary>
+    Public Property MyText() As String
+        Get
+            Return Me.Text
+        End Get
+        Set(ByVal value As String)
+            Me.Text = value
+        End Set
+    End Property
+
     Private Sub GetProgress()
 
         ' Select Case False shows the first hidden block, so each tick adds one block left to
