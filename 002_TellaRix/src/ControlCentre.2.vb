@@ -594,6 +594,70 @@ Partial Class ControlCentre
 
     End Function
 
+    ''' <summary>
+    ''' Closes the remote desktop viewer window; a window already gone is ignored.
+    ''' </summary>
+    Public Sub CloseVNCWindow()
+        Try
+            MyWindow.SendClose()
+        Catch ex As Exception
+        End Try
+        MyWindow = Nothing
+    End Sub
+
+    Private Sub TimerVNCWin_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerVNCWin.Tick
+        ' The viewer's window carries the computer name in its title.
+        GetMyWindow(ComputerName)
+        If MyWindowIsOpen() = True Then
+            TimerVNCWin.Stop()
+            Timer_GetErrorWindow.Stop()
+            MyWindow.Location = myPos
+            VideoStarted = True
+            ButtonCloseWindow.Enabled = True
+            Video.ButtonVideoOff.Show()
+            Link_Monitor.Close()
+            Timer_IsRemoteWindowOpen.Start()
+            ListBox_Computers.Cursor = Cursors.Hand
+            Me.Cursor = Cursors.Default
+        End If
+    End Sub
+
+    Private Sub Timer_GetErrorWindow_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_GetErrorWindow.Tick
+        ' Any other window of the viewer is its error message: it is closed and the viewer started
+        ' again. The fifth attempt asks, as Timer_AudioQuery does, whether to give up.
+        Dim VNCId As Integer
+        Try
+            VNCId = Process_VNC.Id
+        Catch ex As Exception
+            Exit Sub
+        End Try
+        For Each ErrorWindow As SystemWindow In SystemWindow.AllToplevelWindows
+            Dim IsError As Boolean = False
+            Try
+                IsError = ErrorWindow.Process.Id = VNCId AndAlso InStr(ErrorWindow.Title, ComputerName) = 0
+            Catch ex As Exception
+            End Try
+            If IsError Then
+                Timer_GetErrorWindow.Stop()
+                ErrorWindow.SendClose()
+                If Attempts > 4 Then
+                    TimerVNCWin.Stop()
+                    Dim result As String = ShowRequest("VNC " & GetText(79) & " " & GetText(80), GetText(22), GetText(23), "", False, 2)
+                    If Not result = GetText(23) Then
+                        Link_Monitor.Close()
+                        ListBox_Computers.Cursor = Cursors.Hand
+                        ListBox_Computers.Enabled = True
+                        Me.Cursor = Cursors.Default
+                        Exit Sub
+                    End If
+                    Attempts = 0
+                End If
+                StartVNC()
+                Exit Sub
+            End If
+        Next
+    End Sub
+
 #End Region
 
 End Class

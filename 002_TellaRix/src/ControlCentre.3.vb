@@ -453,6 +453,30 @@ Partial Class ControlCentre
 
     End Sub
 
+    Private Sub General_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles General.Click
+        ShowRequest(GetText(41) & vbCrLf & vbCrLf & GetText(43) & vbCrLf & vbCrLf & GetText(44) & vbCrLf & vbCrLf & GetText(45) & vbCrLf & vbCrLf & GetText(46) & vbCrLf & vbCrLf & GetText(47) & vbCrLf & vbCrLf & GetText(42), "", "", "", False, 2)
+    End Sub
+
+    Private Sub IntercomModes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntercomModes.Click
+        ShowRequest(GetText(70) & vbCrLf & vbCrLf & GetText(71) & vbCrLf & GetText(49) & vbCrLf & GetText(50) & vbCrLf & GetText(51) & vbCrLf & GetText(52) & vbCrLf & GetText(53) & vbCrLf & vbCrLf & GetText(72), "", "", "", False, 2)
+    End Sub
+
+    Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
+        IntercomInfo.Panel_Splash.Show()
+        IntercomInfo.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Shows for six seconds which intercom mode the student's computer uses (texts 49 to 53 for
+    ''' modes 1 to 5).
+    ''' </summary>
+    Private Sub ShowMode(ByVal Mode As Byte)
+        IntercomInfo.Label_Mode.Text = GetText(48) & vbCrLf & GetText(48 + Mode) & vbCrLf & vbCrLf & GetText(72)
+        IntercomInfo.Label_Mode.Show()
+        IntercomInfo.CloseWindow = True
+        IntercomInfo.Show()
+    End Sub
+
     Private Sub InternetVideo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InternetVideo.Click
         ' The first two characters of the language pick the help page, so "fr-FR" gives "fr".
         Dim myLanguage As String = DefaultLanguage(0) & DefaultLanguage(1)
@@ -562,7 +586,7 @@ Partial Class ControlCentre
     End Sub
 
     Private Sub ControlCentre_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Video.Left = Me.Left - Video.Left
+        Video.Left = Me.Left - Video.Width
     End Sub
 
     Private Sub SeparateOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparateOff.Click

@@ -114,7 +114,7 @@ Partial Friend Class ControlCentre
             End If
 
             ' Intercom type 3 in the local ini overrides the per-student IntercomType.ini.
-            If ControlCentreIniFile.GetString("Volume", "IntercomType", Nothing) = 3 Then
+            If Val(ControlCentreIniFile.GetString("Volume", "IntercomType", Nothing)) = 3 Then
                 IntercomType = 3
             Else
                 Try
@@ -230,6 +230,28 @@ Partial Friend Class ControlCentre
 
     End Sub
 
+    ''' <summary>
+    ''' The inverse of StartClient: the audio link is stopped and its checks end.
+    ''' </summary>
+    Public Sub StopClient()
+        TimerCheckAudioStarted.Stop()
+        Timer_AudioQuery.Stop()
+
+        WaveIn.Active = False
+        Codec1.Active = False
+        IpClient.Active = False
+        Codec2.Active = False
+        WaveOut.Active = False
+
+        WaveIn.Flush()
+        Codec1.Flush()
+        Codec2.Flush()
+        WaveOut.Flush()
+
+        ListBox_Computers.Cursor = Cursors.Hand
+        Link_Monitor.Close()
+    End Sub
+
     Private Sub ButtonPause_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPause.MouseEnter
         ShowButtonMessage(sender, GetText(17), False)
     End Sub
@@ -261,6 +283,18 @@ Partial Friend Class ControlCentre
         Me.Close()
     End Sub
 
+    Private Sub ControlCentre_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Timer_ShowSplash.Start()
+    End Sub
+
+    Private Sub ControlCentre_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the window any other way cleans up as ButtonQuit does.
+        If IsMic Then WriteThisFile(SSMrep & ComputerName & "\setmix.ini", "          ")
+        CloseConnection()
+        IntercomInfo.Timer_CloseWindow.Stop()
+        IntercomInfo.Close()
+    End Sub
+
     Private Sub ButtonCloseWindow_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCloseWindow.MouseEnter
         ShowButtonMessage(sender, GetText(20), False)
     End Sub
@@ -289,6 +323,23 @@ Partial Friend Class ControlCentre
                     End Try
                 End If
             End If
+        End If
+    End Sub
+
+    Private Sub RemoteShutdown()
+        ' Every listed student computer running the student program (its name.ini exists) is told to
+        ' shut down; the teacher's own computer is asked about separately.
+        For Each PC As String In ListBox_Computers.Items
+            If PC <> MyComputerName AndAlso IO.File.Exists(SSMrep & PC & "\name.ini") Then WriteThisFile(SSMrep & PC & "\shutdown.ini", "          ")
+        Next
+    End Sub
+
+    Private Sub ButtonCall_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCall.Click
+        ' Attention: every listed student computer running the student program gets the black screen.
+        If Me.Cursor = Cursors.Default Then
+            For Each PC As String In ListBox_Computers.Items
+                If PC <> MyComputerName AndAlso IO.File.Exists(SSMrep & PC & "\name.ini") Then WriteThisFile(SSMrep & PC & "\attention.ini", "          ")
+            Next
         End If
     End Sub
 
@@ -358,8 +409,20 @@ Partial Friend Class ControlCentre
         ShowButtonMessage(sender, GetText(26), False)
     End Sub
 
-    Private Sub ButtonMessage_Click(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonMessage.Click
+    Private Sub ButtonMessage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonMessage.Click
         If Me.Cursor = Cursors.Default Then SSMSendMessage()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the chat with the student of the current call, whose login name marks the replies.
+    ''' </summary>
+    Private Sub SSMSendMessage()
+        UserName = Trim(GetUserName(ComputerName))
+        message.Show()
+    End Sub
+
+    Private Sub Shared_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter, ButtonShowMessage.MouseEnter, ButtonShowMessage2.MouseEnter, Label_Microphone.MouseEnter
+        HideInstructions()
     End Sub
 
     Private Sub ButtonIntercom_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonIntercom.MouseEnter

@@ -8,6 +8,7 @@ Public Class IntercomInfo
         Me.Cursor = Cursors.Default
         If CheckInput Then
             CheckInput = False
+            ControlCentre.CheckInput()
         End If
         ControlCentre.Focus()
     End Sub

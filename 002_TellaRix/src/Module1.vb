@@ -610,8 +610,9 @@ Public Class IniFile
         ' The buffer holds 256 characters, so longer values come back cut to 255.
         Dim objResult As New System.Text.StringBuilder(256)
 
+        ' A Nothing default is passed as "", as Windows reads it: Mono cannot marshal Nothing here.
         intCharCount = GetPrivateProfileString( _
-                       Section, Key, [Default], objResult, _
+                       Section, Key, If([Default], ""), objResult, _
                        objResult.Capacity, strFilename)
 
         If intCharCount > 0 Then
