@@ -66,7 +66,7 @@ Partial Public Class ComputerList
         Instring = Environment.GetFolderPath(Environment.SpecialFolder.System)
         ' This keeps the drive root of the system folder, e.g. "C:\Windows\system32" gives "C:\",
         ' then "C:\Program Files (x86)".
-        Instring = Instring.Substring(0, 3)
+        Instring = Strings.Left(Instring, 3)
         StrProgramFilesPath = Instring & "Program Files (x86)"
         ' Without the x86 folder, such as on 32-bit Windows, the normal Program Files folder is
         ' used.

@@ -151,6 +151,9 @@ Partial Public Class RecordingHelp
                 ' name; the rename then consumes it.
                 IO.File.Copy(Application.StartupPath & "\new_rc4.key", saverep & "Profiles\user2.dat", True)
                 My.Computer.FileSystem.RenameFile(Application.StartupPath & "\new_rc4.key", "RC4.key")
+                ' The encryption plugin chosen in the UltraVNC settings is what the viewer is started with.
+                Dim SSMini As New IniFile(Application.StartupPath & "\SSM.ini")
+                SSMini.WriteString("Settings", "EncryptionFile", New IniFile(Application.StartupPath & "\ultravnc.ini").GetString("admin", "DSMPlugin", Nothing))
                 If WinVerNo > 7 Then
                     If IO.File.Exists(Application.StartupPath & "\WIN8\RC4.key") Then
                         IO.File.SetAttributes(Application.StartupPath & "\WIN8\RC4.key", IO.FileAttributes.Normal)
@@ -395,7 +398,7 @@ Partial Public Class RecordingHelp
     ''' <summary>
     ''' The new key is marked for installation on close, and the wizard moves one scaled page right.
     ''' </summary>
-    Private Sub Button_UVNCNext2_Click(sender As Object, e As MouseEventArgs)
+    Private Sub Button_UVNCNext2_Click(sender As Object, e As EventArgs) Handles Button_UVNCNext2.Click
         UVNCNewKey = True
         Pos = Pos + ScaleUp(635, False)
     End Sub

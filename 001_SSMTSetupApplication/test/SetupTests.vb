@@ -1,0 +1,173 @@
+Imports System.IO
+Imports System.Reflection
+Imports Microsoft.Win32
+Imports SSMTSetup_Application
+Imports Xunit
+
+''' <summary>
+''' The setup program's start-up rules and jobs, run through its own form and Module1.
+''' </summary>
+Public Class SetupTests
+
+    Private Const TrialSubKey As String = "AppID\{12C7938E-D7bA-41C6-A37A-A5E4E6-809D4C}"
+    Private Const TrialKey As String = "HKEY_CLASSES_ROOT\" & TrialSubKey
+    Private ReadOnly Ini As String = Path.Combine(Application.StartupPath, "SSM.ini")
+
+    ''' <summary>
+    ''' Calls a member of the form that the program reaches through its own events.
+    ''' </summary>
+    Private Shared Function Run(ByVal Form As ComputerList, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
+        Return GetType(ComputerList).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Form, Args)
+    End Function
+
+    ''' <summary>
+    ''' Answers each question the code asks with its first button, and returns the questions.
+    ''' </summary>
+    Private Shared Function Answering(ByVal Action As Action) As List(Of String)
+        Dim Asked As New List(Of String)
+        Using Clicker As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler Clicker.Tick, Sub()
+                                         If Module1.Dialogue.Visible Then
+                                             Asked.Add(Module1.Dialogue.Label1.Text)
+                                             Module1.Dialogue.Button1.PerformClick()
+                                         End If
+                                     End Sub
+            Clicker.Start()
+            Action()
+        End Using
+        Application.DoEvents()
+        Return Asked
+    End Function
+
+    <Fact>
+    Public Sub LanguageComesFromSSMiniElseFromTheCulture()
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+            Dim Form As New ComputerList
+            Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ComputerList_Load", Nothing, EventArgs.Empty))
+            Assert.Equal("FRANÇAIS", Module1.DefaultLanguage)
+            ' Outside the install folder the program says so and closes.
+            Assert.Equal({Module1.GetText(90).Replace("$", Application.StartupPath)}, Asked)
+            Assert.True(Form.IsDisposed)
+            File.WriteAllText(Ini, "[Settings]" & vbCrLf & "DefaultLanguage=DEUTSCH" & vbCrLf)
+            Answering(Sub() Run(New ComputerList, "ComputerList_Load", Nothing, EventArgs.Empty))
+            Assert.Equal("DEUTSCH", Module1.DefaultLanguage)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+            File.Delete(Ini)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EncryptedTextComesBackOnlyWithItsKey()
+        Dim Secret As String = Module1.psEncrypt("130000000000000000", "Key1")
+        Assert.Equal("130000000000000000", Module1.psDecrypt(Secret, "Key1"))
+        Assert.ThrowsAny(Of Security.Cryptography.CryptographicException)(Function() Module1.psDecrypt(Secret, "OtherKey"))
+        Assert.Throws(Of FormatException)(Function() Module1.psDecrypt("not base64!", "Key1"))
+    End Sub
+
+    <Fact>
+    Public Sub TrialValueMissingOrUnreadableIsInvalidAndAPastDateFails()
+        Dim Form As New ComputerList
+        Dim Saved As Object = Registry.GetValue(TrialKey, "FCLO", Nothing)
+        Try
+            Registry.SetValue(TrialKey, "FCLO", "")
+            Registry.ClassesRoot.OpenSubKey(TrialSubKey, True).DeleteValue("FCLO")
+            Assert.Equal("invalid", Run(Form, "CheckExpiryDate"))
+            Registry.SetValue(TrialKey, "FCLO", "garbage")
+            Assert.Equal("invalid", Run(Form, "CheckExpiryDate"))
+            Registry.SetValue(TrialKey, "FCLO", Module1.psEncrypt(CStr(Now.AddDays(-1).ToFileTime), "YOUR_ENCRYPTION_KEY"))
+            Assert.StartsWith("Fail;", CStr(Run(Form, "CheckExpiryDate")))
+        Finally
+            If Saved Is Nothing Then Registry.ClassesRoot.DeleteSubKeyTree(TrialSubKey, False) Else Registry.SetValue(TrialKey, "FCLO", Saved)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LicenceWhoseCodeIsNotInTheTablesCloses()
+        Dim Form As New ComputerList
+        Module1.DefaultLanguage = "ENGLISH"
+        Module1.saverep = Path.Combine(Path.GetTempPath(), "ssmt-clf-" & Guid.NewGuid.ToString("N")) & "/"
+        Directory.CreateDirectory(Module1.saverep)
+        Try
+            Dim Lines(20) As String
+            Lines(1) = "AAA8"            ' box key 1
+            Lines(2) = "AAAAACAC"        ' code from the first letter of line 5
+            Lines(5) = "ZZZZZZZZ"
+            Lines(20) = Module1.psEncrypt("0", CStr(Form.ListBoxCode4.Items(6)))
+            File.WriteAllText(Module1.saverep & "SSM.clf", String.Join(vbCrLf, Lines))
+            Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ReadLicense"))
+            Assert.Equal({Module1.GetText(74)}, Asked)
+            Assert.True(Form.IsDisposed)
+        Finally
+            Directory.Delete(Module1.saverep, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CreateListWritesOneNameALineAndListDone()
+        Dim Form As New ComputerList
+        Dim List As String = Path.Combine(Application.StartupPath, "ComputerList.lst")
+        Module1.DefaultLanguage = "ENGLISH"
+        Form.ListBox2.Items.AddRange(New Object() {"PC02", "PC01"})
+        Try
+            Answering(Sub() Run(Form, "ButtonCreateList_Click", Nothing, EventArgs.Empty))
+            Assert.Equal(New String() {"PC01", "PC02"}, File.ReadAllLines(List))
+            Assert.Equal("Yes", New IniFile(Application.StartupPath & "\SSM.ini").GetString("Settings", "ListDone", Nothing))
+        Finally
+            File.Delete(List)
+            File.Delete(Ini)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SelectAllTakesEachNameOnceAndFortyAtMost()
+        Dim Form As New ComputerList
+        Module1.DefaultLanguage = "ENGLISH"
+        For i = 1 To 45
+            Form.ListBox1.Items.Add("PC" & i)
+        Next
+        Form.ListBox2.Items.Add("PC3")
+        Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ButtonSelectAll_Click", Nothing, EventArgs.Empty))
+        Assert.Equal(40, Form.ListBox2.Items.Count)
+        Assert.Equal(40, Form.ListBox2.Items.Cast(Of String).Distinct.Count)
+        Assert.Equal({Module1.GetText(52)}, Asked)
+    End Sub
+
+    <Fact>
+    Public Sub ComputersOfTheNetworkAreListed()
+        Dim Form As New ComputerList
+        Dim Hosts As String = Path.GetTempFileName()
+        Module1.DefaultLanguage = "ENGLISH"
+        File.WriteAllText(Hosts, "PC02" & vbLf & "PC01" & vbLf)
+        Environment.SetEnvironmentVariable("SSM_NETWORK_HOSTS", Hosts)
+        Try
+            Run(Form, "ButtonGetNames_Click", Nothing, EventArgs.Empty)
+            Dim Until As Date = Now.AddSeconds(20)
+            Do While Form.Timer_Progress.Enabled And Now < Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.False(Form.Timer_Progress.Enabled)
+            Assert.Equal(New String() {"PC01", "PC02"}, Form.ListBox1.Items.Cast(Of String).OrderBy(Function(Name) Name))
+        Finally
+            Environment.SetEnvironmentVariable("SSM_NETWORK_HOSTS", Nothing)
+            File.Delete(Hosts)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HidingHelpShowsItsOwnPageOnly()
+        Dim Help As RecordingHelp = Global.SSMTSetup_Application.My.MyProject.Forms.RecordingHelp
+        Module1.DefaultLanguage = "ENGLISH"
+        Run(New ComputerList, "HideFolderServer_Click", Nothing, EventArgs.Empty)
+        Try
+            Assert.True(Help.Panel_HideServer.Visible)
+            Assert.False(Help.Panel_Help.Visible Or Help.Panel_UVNCHelp.Visible Or Help.Panel_Unblock.Visible)
+        Finally
+            Help.Close()
+        End Try
+    End Sub
+
+End Class
