@@ -232,10 +232,7 @@ Partial Public Class ComputerList
     End Sub
 
     Private Sub HowToUse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToUse.Click
-        Using New HourGlass
-            Process.Start("https://www.vendor.example/Help/SSMT_" & DefaultLanguage(0) + DefaultLanguage(1) & ".html#use")
-            Sleep(1000)
-        End Using
+        ShowVideo()
     End Sub
 
 End Class
