@@ -2191,7 +2191,7 @@ Partial Class RecordingHelp
         Me.Panel_Unblock.Controls.Add(Me.Label_Unblock)
         Me.Panel_Unblock.Location = New System.Drawing.Point(0, 0)
         Me.Panel_Unblock.Name = "Panel_Unblock"
-        Me.Panel_Unblock.Size = New System.Drawing.Size(635, 268)
+        Me.Panel_Unblock.Size = New System.Drawing.Size(625, 268)
         Me.Panel_Unblock.TabIndex = 179
         Me.Panel_Unblock.Visible = False
         '
@@ -2201,7 +2201,7 @@ Partial Class RecordingHelp
         Me.Label_Unblock.ForeColor = System.Drawing.Color.DarkBlue
         Me.Label_Unblock.Location = New System.Drawing.Point(10, 5)
         Me.Label_Unblock.Name = "Label_Unblock"
-        Me.Label_Unblock.Size = New System.Drawing.Size(615, 30)
+        Me.Label_Unblock.Size = New System.Drawing.Size(610, 30)
         Me.Label_Unblock.TabIndex = 164
         Me.Label_Unblock.Text = "If the firewall blocks the program, allow it (left) or add it to the exceptions (right)."
         '
@@ -2213,7 +2213,7 @@ Partial Class RecordingHelp
         Me.Button_FirewallBlocking.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button_FirewallBlocking.Location = New System.Drawing.Point(10, 40)
         Me.Button_FirewallBlocking.Name = "Button_FirewallBlocking"
-        Me.Button_FirewallBlocking.Size = New System.Drawing.Size(300, 175)
+        Me.Button_FirewallBlocking.Size = New System.Drawing.Size(300, 170)
         Me.Button_FirewallBlocking.TabIndex = 165
         Me.Button_FirewallBlocking.TabStop = False
         Me.Button_FirewallBlocking.UseVisualStyleBackColor = False
@@ -2224,9 +2224,9 @@ Partial Class RecordingHelp
         Me.Button_Exceptions.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button_Exceptions.FlatAppearance.BorderSize = 0
         Me.Button_Exceptions.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button_Exceptions.Location = New System.Drawing.Point(325, 40)
+        Me.Button_Exceptions.Location = New System.Drawing.Point(320, 40)
         Me.Button_Exceptions.Name = "Button_Exceptions"
-        Me.Button_Exceptions.Size = New System.Drawing.Size(300, 175)
+        Me.Button_Exceptions.Size = New System.Drawing.Size(300, 170)
         Me.Button_Exceptions.TabIndex = 166
         Me.Button_Exceptions.TabStop = False
         Me.Button_Exceptions.UseVisualStyleBackColor = False
@@ -2235,9 +2235,9 @@ Partial Class RecordingHelp
         '
         Me.Label_Exceptions.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_Exceptions.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label_Exceptions.Location = New System.Drawing.Point(325, 220)
+        Me.Label_Exceptions.Location = New System.Drawing.Point(320, 213)
         Me.Label_Exceptions.Name = "Label_Exceptions"
-        Me.Label_Exceptions.Size = New System.Drawing.Size(190, 40)
+        Me.Label_Exceptions.Size = New System.Drawing.Size(205, 52)
         Me.Label_Exceptions.TabIndex = 167
         '
         'Button_UnblockClose
@@ -2245,7 +2245,7 @@ Partial Class RecordingHelp
         Me.Button_UnblockClose.BackColor = System.Drawing.Color.LightSkyBlue
         Me.Button_UnblockClose.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button_UnblockClose.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button_UnblockClose.Location = New System.Drawing.Point(535, 222)
+        Me.Button_UnblockClose.Location = New System.Drawing.Point(530, 222)
         Me.Button_UnblockClose.Name = "Button_UnblockClose"
         Me.Button_UnblockClose.Size = New System.Drawing.Size(90, 35)
         Me.Button_UnblockClose.TabIndex = 168
@@ -2262,7 +2262,7 @@ Partial Class RecordingHelp
         Me.Panel_HideServer.Controls.Add(Me.Label_HideServer)
         Me.Panel_HideServer.Location = New System.Drawing.Point(0, 0)
         Me.Panel_HideServer.Name = "Panel_HideServer"
-        Me.Panel_HideServer.Size = New System.Drawing.Size(635, 268)
+        Me.Panel_HideServer.Size = New System.Drawing.Size(625, 268)
         Me.Panel_HideServer.TabIndex = 180
         Me.Panel_HideServer.Visible = False
         '
@@ -2272,7 +2272,7 @@ Partial Class RecordingHelp
         Me.Label_HideServer.ForeColor = System.Drawing.Color.DarkBlue
         Me.Label_HideServer.Location = New System.Drawing.Point(10, 5)
         Me.Label_HideServer.Name = "Label_HideServer"
-        Me.Label_HideServer.Size = New System.Drawing.Size(615, 60)
+        Me.Label_HideServer.Size = New System.Drawing.Size(610, 60)
         Me.Label_HideServer.TabIndex = 169
         Me.Label_HideServer.Text = "How to hide the server and the common folder from the students' computers."
         '
@@ -2304,7 +2304,7 @@ Partial Class RecordingHelp
         Me.Button15.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button15.FlatAppearance.BorderSize = 0
         Me.Button15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button15.Location = New System.Drawing.Point(325, 70)
+        Me.Button15.Location = New System.Drawing.Point(320, 70)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(300, 120)
         Me.Button15.TabIndex = 172
@@ -2315,7 +2315,7 @@ Partial Class RecordingHelp
         '
         Me.Label15.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label15.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label15.Location = New System.Drawing.Point(325, 195)
+        Me.Label15.Location = New System.Drawing.Point(320, 195)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(300, 20)
         Me.Label15.TabIndex = 173
@@ -2325,7 +2325,7 @@ Partial Class RecordingHelp
         Me.Button_HideServerClose.BackColor = System.Drawing.Color.LightSkyBlue
         Me.Button_HideServerClose.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button_HideServerClose.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button_HideServerClose.Location = New System.Drawing.Point(535, 222)
+        Me.Button_HideServerClose.Location = New System.Drawing.Point(530, 222)
         Me.Button_HideServerClose.Name = "Button_HideServerClose"
         Me.Button_HideServerClose.Size = New System.Drawing.Size(90, 35)
         Me.Button_HideServerClose.TabIndex = 174
