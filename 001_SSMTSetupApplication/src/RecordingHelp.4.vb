@@ -53,7 +53,7 @@ Partial Public Class RecordingHelp
             Dim newlocation As New Point
             newlocation.X = X
             newlocation.Y = Y
-            Volume_Setup.VolWindow.Location = newlocation
+            If Volume_Setup.VolWindow IsNot Nothing Then Volume_Setup.VolWindow.Location = newlocation
             Volume_Setup.ListBox_Mixers.Show()
             Volume_Setup.ListBox_DestLines.Show()
             Volume_Setup.Label_Box1.Show()
@@ -117,7 +117,7 @@ Partial Public Class RecordingHelp
         newlocation.X = X
         newlocation.Y = Y
         Volume_Setup.Button_Quit.Hide()
-        Volume_Setup.VolWindow.Location = newlocation
+        If Volume_Setup.VolWindow IsNot Nothing Then Volume_Setup.VolWindow.Location = newlocation
         Volume_Setup.Label_RecordingInstructions.Show()
         Volume_Setup.ListBox_Mixers.Show()
         Volume_Setup.ListBox_DestLines.Show()

@@ -170,4 +170,53 @@ Public Class SetupTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SoundSetUpWritesTheLevelDeviceWindowAndIntercomType()
+        Dim Setup As Volume_Setup = Global.SSMTSetup_Application.My.MyProject.Forms.Volume_Setup
+        Dim Stand As String = Path.Combine(Path.GetTempPath(), "ssmt-vol-" & Guid.NewGuid.ToString("N"))
+        Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Dim Vol As String = Path.Combine(Application.StartupPath, "MWA_vol.ini")
+        Module1.DefaultLanguage = "ENGLISH"
+        Module1.WinVerNo = 8
+        Dim Form As New ComputerList
+        Module1.ScaleW = Form.Width / 812   ' as ComputerList_Load sets them
+        Module1.ScaleH = Form.Height / 768
+        ' An X window program under the name the code starts stands in for the Windows sound window.
+        Directory.CreateDirectory(Stand)
+        File.Copy("/usr/bin/xmessage", Path.Combine(Stand, "rundll32.exe"))
+        Environment.SetEnvironmentVariable("PATH", Stand & ":" & OldPath)
+        File.Delete(Vol)
+        Try
+            Dim Texts() As String = {Module1.GetVolText(19), Module1.GetVolText(17), Module1.GetVolText(18)}
+            Run(Form, "Button_VolSetup_Click", Nothing, EventArgs.Empty)
+            Dim Until As Date = Now.AddSeconds(20)
+            Do While Setup.VolWindow Is Nothing And Now < Until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Dim Title As String = Setup.VolWindow.Title
+            Dim Asked As List(Of String) = Answering(Sub()
+                                                         Setup.Button_Skip.PerformClick()
+                                                         Setup.Button_Fail.PerformClick()
+                                                         Setup.TrackBar1.Value = 7
+                                                         Setup.CheckBox1.Checked = True
+                                                         Setup.Button_Continue.PerformClick()
+                                                         Setup.CheckBox_Test.Checked = True
+                                                         Setup.Button_Continue.PerformClick()
+                                                     End Sub)
+            Assert.Equal(Texts, Asked)
+            Assert.True(Setup.IsDisposed)
+            Dim MWAini As New IniFile(Application.StartupPath & "\MWA_vol.ini")
+            Assert.Equal("7", MWAini.GetString("Volume", "InputVol", Nothing))
+            Assert.Equal("", MWAini.GetString("Volume", "DeviceMic", "none"))
+            Assert.Equal(Title, MWAini.GetString("Volume", "VolWindowName", Nothing))
+            Assert.Equal("3", MWAini.GetString("Volume", "IntercomType", Nothing))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+            Directory.Delete(Stand, True)
+            File.Delete(Vol)
+            If Not Setup.Process_VolWindow.HasExited Then Setup.Process_VolWindow.Kill()
+        End Try
+    End Sub
+
 End Class
