@@ -37,39 +37,6 @@ Module Module1
     Public Dialogue As New Request
 
     ''' <summary>
-    ''' IsUnicode reads the file as UTF-16 instead of UTF-8.
-    ''' </summary>
-    Public Function ReadThisFile(ByVal FileName As String, ByVal IsUnicode As Boolean)
-
-        Dim ss As String = ""
-        Dim fs As FileStream
-        Dim sw As StreamReader
-        Dim Decoded As Encoding
-
-        Try
-
-            Decoded = If(IsUnicode, Encoding.Unicode, Encoding.UTF8)
-
-            ' Only IOException, which covers missing files and folders, gives Nothing. Other
-            ' exceptions, such as access denied, reach the caller.
-            fs = New FileStream(FileName, FileMode.Open, FileAccess.Read)
-            sw = New StreamReader(fs, Decoded)
-            ss = sw.ReadToEnd()
-
-            fs.Close()
-            sw.Close()
-
-            ReadThisFile = ss
-
-        Catch ex As System.IO.IOException
-
-            ReadThisFile = Nothing
-
-        End Try
-
-    End Function
-
-    ''' <summary>
     ''' LineNo is the zero-based row in the language's list box. A row out of range throws.
     ''' </summary>
     Function GetText(ByVal LineNo As Integer)

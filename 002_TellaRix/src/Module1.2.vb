@@ -355,6 +355,39 @@ Partial Module Module1
 
 #End Region
 
+    ''' <summary>
+    ''' IsUnicode (the setup program's second argument) reads the file as UTF-16 instead of UTF-8.
+    ''' </summary>
+    Public Function ReadThisFile(ByVal FileName As String, Optional ByVal IsUnicode As Boolean = False)
+
+        Dim ss As String = ""
+        Dim fs As FileStream
+        Dim sw As StreamReader
+        Dim Decoded As Encoding
+
+        Try
+
+            Decoded = If(IsUnicode, Encoding.Unicode, Encoding.UTF8)
+
+            ' Only IOException, which covers missing files and folders, gives Nothing. Other
+            ' exceptions, such as access denied, reach the caller.
+            fs = New FileStream(FileName, FileMode.Open, FileAccess.Read)
+            sw = New StreamReader(fs, Decoded)
+            ss = sw.ReadToEnd()
+
+            fs.Close()
+            sw.Close()
+
+            ReadThisFile = ss
+
+        Catch ex As System.IO.IOException
+
+            ReadThisFile = Nothing
+
+        End Try
+
+    End Function
+
     Public Function WriteThisFile(ByVal FileName As String, Optional ByVal Contents As String = "")
 
         Dim fs As FileStream

@@ -38,36 +38,6 @@ Module Module1
 
     Public Declare Auto Function dmm_SetMute Lib "dmm_volume.dll" (ByVal chanel As Integer, ByVal value As Boolean) As Boolean
 
-    Public Function ReadThisFile(ByVal FileName As String)
-
-        Dim ss As String = ""
-        Dim fs As FileStream
-        Dim sw As StreamReader
-        Dim Decoded As Encoding
-
-        Try
-
-            Decoded = Encoding.UTF8
-
-            ' Only IOException, which covers missing files and folders, gives Nothing. Other
-            ' exceptions, such as access denied, reach the caller.
-            fs = New FileStream(FileName, FileMode.Open, FileAccess.Read)
-            sw = New StreamReader(fs, Decoded)
-            ss = sw.ReadToEnd()
-
-            fs.Close()
-            sw.Close()
-
-            ReadThisFile = ss
-
-        Catch ex As System.IO.IOException
-
-            ReadThisFile = Nothing
-
-        End Try
-
-    End Function
-
     Sub InstructionFile(ByVal FileType As String, ByVal rep As String)
 
         Dim IniFilename As String
