@@ -16,7 +16,10 @@
      starting with ';' or '#' are skipped), each as a server "\\NAME" (a container with no shares
      known). Without that variable there is no network (ERROR_NO_NETWORK).
    dmm_volume: dmm_GetVolume, dmm_SetVolume, dmm_SetMute - a volume level (0 to 100, starting
-     at 100) and a mute flag for each channel, kept in memory. */
+     at 100) and a mute flag for each channel, kept in memory.
+   winmm: mixerGetNumDevs, mixerGetDevCapsA, mixerGetLineInfoA - a mixer for each of the
+     machine's capture devices (ALSA's /proc/asound/pcm, named as the audio stand-in names them),
+     whose destination lines are that device's streams ("playback 1", "capture 1"). */
 
 #define _GNU_SOURCE
 #include <ctype.h>
@@ -24,6 +27,7 @@
 #include <dlfcn.h>
 #include <errno.h>
 #include <pthread.h>
+#include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
@@ -411,3 +415,67 @@ static int volume[8] = { 100, 100, 100, 100, 100, 100, 100, 100 }, muted[8];
 int dmm_GetVolume(int channel) { return volume[channel & 7]; }
 int dmm_SetVolume(int channel, int value) { volume[channel & 7] = value; return 1; }
 int dmm_SetMute(int channel, int value) { muted[channel & 7] = value != 0; return 1; }
+
+/* ---------- winmm ---------- */
+
+typedef struct { short wMid, wPid; int vDriverVersion; char szPname[32]; int fdwSupport, cDestinations; } MIXERCAPSA;
+typedef struct {
+    int cbStruct, dwDestination, dwSource, dwLineID, fdwLine; uintptr_t dwUser;
+    int dwComponentType, cChannels, cConnections, cControls; char szShortName[16], szName[64];
+    int dwType, dwDeviceID; short wMid, wPid; int vDriverVersion; char szPname[32];
+} MIXERLINEA;
+
+/* Line n (0-based) of /proc/asound/pcm that has a capture stream, split on " : "; 0 if none. */
+static int capture_device(int n, char fields[8][64])
+{
+    char line[512];
+    int found = -1, count = 0;
+    FILE *f = fopen("/proc/asound/pcm", "r");
+    if (!f) return 0;
+    while (found < n && fgets(line, sizeof line, f)) {
+        line[strcspn(line, "\n")] = 0;
+        if (!strstr(line, ": capture")) continue;
+        found++;
+        if (found < n) continue;
+        count = 0;
+        for (char *p = line, *q; p && count < 8; p = q ? q + 3 : NULL, count++) {
+            q = strstr(p, " : ");
+            span t = trim(p, q ? (size_t)(q - p) : strlen(p));
+            snprintf(fields[count], 64, "%.*s", (int)t.len, t.start);
+        }
+    }
+    fclose(f);
+    return found == n ? count : 0;
+}
+
+unsigned mixerGetNumDevs(void)
+{
+    char fields[8][64];
+    unsigned n = 0;
+    while (capture_device(n, fields)) n++;
+    return n;
+}
+
+int mixerGetDevCapsA(unsigned id, MIXERCAPSA *caps, unsigned size)
+{
+    char fields[8][64];
+    int count = capture_device(id, fields);
+    if (!count || size < sizeof *caps) return 2; /* MMSYSERR_BADDEVICEID */
+    memset(caps, 0, sizeof *caps);
+    snprintf(caps->szPname, sizeof caps->szPname, "%.31s", fields[count > 1 ? 1 : 0]);
+    caps->cDestinations = count > 2 ? count - 2 : 0;
+    return 0;
+}
+
+int mixerGetLineInfoA(void *mixer, MIXERLINEA *line, unsigned flags)
+{
+    char fields[8][64];
+    int count = capture_device((int)(intptr_t)mixer, fields);
+    (void)flags;
+    if (!count) return 2;
+    if (line->dwDestination < 0 || line->dwDestination >= count - 2) return 1025; /* MIXERR_INVALLINE */
+    snprintf(line->szName, sizeof line->szName, "%s", fields[2 + line->dwDestination]);
+    snprintf(line->szShortName, sizeof line->szShortName, "%.15s", fields[2 + line->dwDestination]);
+    snprintf(line->szPname, sizeof line->szPname, "%.31s", fields[1]);
+    return 0;
+}
