@@ -68,10 +68,11 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' The sound set-up texts: LineNo is the zero-based row in Volume_Setup's list box of the
-    ''' language. A "#" in a stored line becomes a line break.
+    ''' Any language other than the four named ones falls back to the English list. LineNo must be a
+    ''' valid index in that list. A "#" in a stored line becomes a line break, so "A#B" shows as two
+    ''' lines.
     ''' </summary>
-    Function GetVolText(ByVal LineNo As Integer, Optional ByVal ItemNo As Integer = 0, Optional ByVal IsDefaultLanguage As Boolean = False)
+    Function GetVolText(LineNo As Integer, Optional ItemNo As Integer = 0, Optional IsDefaultLanguage As Boolean = False)
         Dim Txt = ""
         If DefaultLanguage = "FRANÇAIS" Then
             Txt = Volume_Setup.ListBox_FR.Items(LineNo)

@@ -239,28 +239,6 @@ Partial Public Class RecordingHelp
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' Any language other than the four named ones falls back to the English list. LineNo must be a
-    ''' valid index in that list. A "#" in a stored line becomes a line break, so "A#B" shows as two
-    ''' lines.
-    ''' </summary>
-    Private Function GetVolText(LineNo As Integer, Optional ItemNo As Integer = 0, Optional IsDefaultLanguage As Boolean = False)
-        Dim Txt = ""
-        If DefaultLanguage = "FRANÇAIS" Then
-            Txt = Volume_Setup.ListBox_FR.Items(LineNo)
-        ElseIf DefaultLanguage = "ITALIANO" Then
-            Txt = Volume_Setup.ListBox_IT.Items(LineNo)
-        ElseIf DefaultLanguage = "ESPAÑOL" Then
-            Txt = Volume_Setup.ListBox_ES.Items(LineNo)
-        ElseIf DefaultLanguage = "DEUTSCH" Then
-            Txt = Volume_Setup.ListBox_DE.Items(LineNo)
-        Else
-            Txt = Volume_Setup.ListBox_EN.Items(LineNo)
-        End If
-        Txt = Txt.Replace("#", vbNewLine)
-        Return Txt
-    End Function
-
     Private Sub SetLabels()
         Me.Text = GetText(5)
         If WinVerNo > 5 Then
