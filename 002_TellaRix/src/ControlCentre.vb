@@ -274,12 +274,6 @@ Partial Friend Class ControlCentre
 
 
     Private Sub ButtonQuit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonQuit.Click
-        ' The student is switched back to mix before the link drops, because no file can be
-        ' written once the app closes.
-        If IsMic Then WriteThisFile(SSMrep & ComputerName & "\setmix.ini", "          ")
-        CloseConnection()
-        IntercomInfo.Timer_CloseWindow.Stop()
-        IntercomInfo.Close()
         Me.Close()
     End Sub
 
@@ -288,7 +282,8 @@ Partial Friend Class ControlCentre
     End Sub
 
     Private Sub ControlCentre_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing the window any other way cleans up as ButtonQuit does.
+        ' The student is switched back to mix before the link drops, because no file can be
+        ' written once the app closes.
         If IsMic Then WriteThisFile(SSMrep & ComputerName & "\setmix.ini", "          ")
         CloseConnection()
         IntercomInfo.Timer_CloseWindow.Stop()
