@@ -36,7 +36,7 @@ Partial Public Class ComputerList
         Dim RC4ClientKey As New FileInfo(saverep & "\Profiles\user2.dat")
         Dim Pw1 As String = VNCKey.GetString("ultravnc", "passwd", Nothing)
         Dim Pw2 As String = CStr(ReadThisFile(saverep & "\Profiles\user1.dat", False))
-        Pw2 = psDecrypt(Pw2, "ChangeMoi!")
+        Pw2 = psDecrypt(Pw2, "ENCRYPTION_KEY_PLACEHOLDER")
         ' Keys count as matching when size and last-write time agree; contents are never compared.
         ' Both FileInfo properties are read, and Length throws if either file is missing.
         If RC4Key.Length = RC4ClientKey.Length And RC4Key.LastWriteTime = RC4ClientKey.LastWriteTime Then

@@ -1,7 +1,6 @@
 Imports System.Text
 Imports System.IO
 Imports System.Runtime.InteropServices
-Imports System.Windows.Forms
 Imports System.Security.Cryptography
 
 Module Module1
@@ -28,11 +27,6 @@ Module Module1
     ''' True when an UltraVNC password and key were already made (SSM.ini EncryptionFile).
     ''' </summary>
     Public UVNCAlreadyDone As Boolean
-
-    ''' <summary>
-    ''' The DES initialisation vector shared with the control centre, which decrypts what is written here.
-    ''' </summary>
-    Private lbtVector() As Byte = {1, 2, 3, 4, 5, 6, 7, 8}
 
     Public Dialogue As New Request
 
@@ -99,18 +93,6 @@ Module Module1
         des.Key = Encoding.ASCII.GetBytes(Left(Key & Space(8), 8))
         des.IV = lbtVector
         Return Convert.ToBase64String(des.CreateEncryptor().TransformFinalBlock(buffer, 0, buffer.Length))
-    End Function
-
-    ''' <summary>
-    ''' The reverse of psEncrypt. Text that is not Base64 throws FormatException, and a wrong key
-    ''' or damaged text throws CryptographicException.
-    ''' </summary>
-    Public Function psDecrypt(ByVal sQueryString As String, ByVal Key As String) As String
-        Dim des As New DESCryptoServiceProvider
-        Dim buffer() As Byte = Convert.FromBase64String(sQueryString)
-        des.Key = Encoding.ASCII.GetBytes(Left(Key & Space(8), 8))
-        des.IV = lbtVector
-        Return Encoding.UTF8.GetString(des.CreateDecryptor().TransformFinalBlock(buffer, 0, buffer.Length))
     End Function
 
     Private Generator As New Random

@@ -523,7 +523,7 @@ Partial Class ControlCentre
         End If
 
         ' The stored password is decrypted before being put on the viewer's command line.
-        PWString = psDecrypt(PWString, "ChangeMoi!")
+        PWString = psDecrypt(PWString, "ENCRYPTION_KEY_PLACEHOLDER")
 
         Timer_GetErrorWindow.Start()
         TimerVNCWin.Start()

@@ -458,7 +458,7 @@ Partial Class ControlCentre
     End Sub
 
     Private Sub IntercomModes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntercomModes.Click
-        ShowRequest(GetText(70) & vbCrLf & vbCrLf & GetText(71) & vbCrLf & GetText(49) & vbCrLf & GetText(50) & vbCrLf & GetText(51) & vbCrLf & GetText(52) & vbCrLf & GetText(53) & vbCrLf & vbCrLf & GetText(72), "", "", "", False, 2)
+        ShowRequest(GetText(70) & vbCrLf & vbCrLf & GetText(71) & vbCrLf & GetText(48) & vbCrLf & GetText(49) & vbCrLf & GetText(51) & vbCrLf & GetText(52) & vbCrLf & GetText(53) & vbCrLf & vbCrLf & GetText(72), "", "", "", False, 2)
     End Sub
 
     Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
@@ -467,11 +467,11 @@ Partial Class ControlCentre
     End Sub
 
     ''' <summary>
-    ''' Shows for six seconds which intercom mode the student's computer uses (texts 49 to 53 for
-    ''' modes 1 to 5).
+    ''' Shows for six seconds which intercom mode the student's computer uses (texts 48, 49 and 51
+    ''' to 53 for modes 1 to 5; text 50 is the no-audio question's).
     ''' </summary>
     Private Sub ShowMode(ByVal Mode As Byte)
-        IntercomInfo.Label_Mode.Text = GetText(48) & vbCrLf & GetText(48 + Mode) & vbCrLf & vbCrLf & GetText(72)
+        IntercomInfo.Label_Mode.Text = GetText(70) & vbCrLf & GetText(Choose(Mode, 48, 49, 51, 52, 53)) & vbCrLf & vbCrLf & GetText(72)
         IntercomInfo.Label_Mode.Show()
         IntercomInfo.CloseWindow = True
         IntercomInfo.Show()

@@ -1,6 +1,7 @@
 Imports System.Text
 Imports System.Runtime.InteropServices
 Imports System.IO
+Imports System.Security.Cryptography
 
 ' The members that the setup program (001) and the control centre share; 001 compiles this file too.
 Partial Module Module1
@@ -22,6 +23,23 @@ Partial Module Module1
     Public Declare Auto Function SetForegroundWindow Lib "user32.dll" (ByVal Hwnd As IntPtr) As Boolean
 
     Public Declare Sub Sleep Lib "kernel32.dll" (ByVal WaitTime As Int32)
+
+    ''' <summary>
+    ''' The DES initialisation vector of psEncrypt (the setup program's) and psDecrypt.
+    ''' </summary>
+    Private lbtVector() As Byte = {1, 2, 3, 4, 5, 6, 7, 8}
+
+    ''' <summary>
+    ''' The reverse of psEncrypt. Text that is not Base64 throws FormatException, and a wrong key
+    ''' or damaged text throws CryptographicException.
+    ''' </summary>
+    Public Function psDecrypt(ByVal sQueryString As String, ByVal Key As String) As String
+        Dim des As New DESCryptoServiceProvider
+        Dim buffer() As Byte = Convert.FromBase64String(sQueryString)
+        des.Key = Encoding.ASCII.GetBytes(Left(Key & Space(8), 8))
+        des.IV = lbtVector
+        Return Encoding.UTF8.GetString(des.CreateDecryptor().TransformFinalBlock(buffer, 0, buffer.Length))
+    End Function
 
 #Region "Show Dialogue commands"
 

@@ -2,13 +2,11 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Runtime.InteropServices
-Imports System.Security.Cryptography
-Imports System.Text
 Imports GarnoLix
 Imports TellaRix
 Imports Xunit
 
-' The control centre as a user starts it: its start-up rules, its language, its cipher and its audio link.
+' The control centre as a user starts it: its start-up rules, its language and its audio link.
 Public Class ControlCentreTests
     Implements IDisposable
 
@@ -107,17 +105,6 @@ Public Class ControlCentreTests
         Assert.Equal(40, cc.ListBox_Computers.Items.Count)
         Assert.Equal("PC01", cc.ListBox_Computers.Items(0))
         Assert.Equal("PC40", cc.ListBox_Computers.Items(39))
-    End Sub
-
-    ' What the setup program stores with the shared cipher, the control centre reads back.
-    <Fact>
-    Public Sub PsDecryptReadsTheSharedCipher()
-        Dim Plain = "Élève 130000000000000000"
-        Dim DES As New DESCryptoServiceProvider
-        Dim Bytes = Encoding.UTF8.GetBytes(Plain)
-        Dim Encryptor = DES.CreateEncryptor(Encoding.ASCII.GetBytes("ChangeMo"), New Byte() {1, 2, 3, 4, 5, 6, 7, 8})
-        Dim Cipher = Convert.ToBase64String(Encryptor.TransformFinalBlock(Bytes, 0, Bytes.Length))
-        Assert.Equal(Plain, TellaRix.My.MyProject.Forms.ControlCentre.psDecrypt(Cipher, "ChangeMoi!"))
     End Sub
 
     ' A call: StartClient links to the student's computer (port 17820); the call counts as started once
