@@ -78,7 +78,7 @@ Partial Public Class ComputerList
 
     Private Sub ButtonAddName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddName.Click
         Dim Name As String = ShowAsk(GetText(54), GetText(71), "", False, False)
-        If Name = Nothing Or Name = "Cancel" Then Exit Sub
+        If Trim(Name) = Nothing Or Name = "Cancel" Then Exit Sub
         Name = Name.Trim
         If ListBox2.Items.Contains(Name) Then Exit Sub
         If ListBox2.Items.Count >= 40 Then
