@@ -165,14 +165,13 @@ Public Class ControlsTests
         Assert.Matches("Mode 1: .*\r\nMode 2: .*\r\nMode 3: .*\r\nMode 4: .*\r\nMode 5: ", Texts(1))
         cc.About.PerformClick()
         Assert.True(TellaRix.My.MyProject.Forms.IntercomInfo.Panel_Splash.Visible)
-        ' The hints need the control centre on screen; its start-up (and licence check) is not this test's.
-        GetType(Form).GetEvent("Load").RemoveEventHandler(cc, [Delegate].CreateDelegate(GetType(EventHandler), cc, "ControlCentre_Load"))
-        cc.Show()
+        ' The form stays hidden (no start-up), so the hint's own visibility is read: Mono's is_visible.
+        Dim Shown = Function(c As Control) CBool(GetType(Control).GetField("is_visible", Hidden).GetValue(c))
         Raise(cc.ButtonCall, "OnMouseEnter")
-        Assert.True(cc.Instructions.Visible And cc.Shadow.Visible)
+        Assert.True(Shown(cc.Instructions) And Shown(cc.Shadow))
         Assert.Equal(GetText(29), cc.Instructions.Text)
         Raise(cc.Label_Microphone, "OnMouseEnter")
-        Assert.False(cc.Instructions.Visible Or cc.Shadow.Visible)
+        Assert.False(Shown(cc.Instructions) Or Shown(cc.Shadow))
     End Sub
 
     ' Closing the splash runs the device check: a DeviceMic that the first input device does not match (no
