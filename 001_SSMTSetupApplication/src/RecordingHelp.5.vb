@@ -179,7 +179,7 @@ Partial Public Class RecordingHelp
             If System.IO.File.Exists(Application.StartupPath & "\WIN8\ultravnc.ini") Then
                 System.IO.File.Delete(Application.StartupPath & "\WIN8\ultravnc.ini")
             End If
-            System.IO.File.Copy(Application.StartupPath & "\ultravnc.ini", Application.StartupPath & "\win8\ultravnc.ini")
+            System.IO.File.Copy(Application.StartupPath & "\ultravnc.ini", Application.StartupPath & "\WIN8\ultravnc.ini")
         End If
     End Sub
 End Class
