@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports Microsoft.Win32
 Imports SSMTSetup_Application
 Imports Xunit
@@ -38,6 +39,19 @@ Public Class SetupTests
         Application.DoEvents()
         Return Asked
     End Function
+
+    <DllImport("__Internal")>
+    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
+    End Function
+
+    Private Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim Until As Date = Now.AddSeconds(20)
+        Do Until Done() Or Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
 
     <Fact>
     Public Sub LanguageComesFromSSMiniElseFromTheCulture()
@@ -170,10 +184,55 @@ Public Class SetupTests
         End Try
     End Sub
 
+    ' The UltraVNC wizard, on the forms' default instances as they reach each other: the settings
+    ' program (the build's stand-in beside the tests) is found in front, makes the key, and closing
+    ' the help installs it.
+    <Fact>
+    Public Sub TheUltraVncWizardInstallsTheNewKey()
+        Dim Form As ComputerList = Global.SSMTSetup_Application.My.MyProject.Forms.ComputerList
+        Dim Help As RecordingHelp = Global.SSMTSetup_Application.My.MyProject.Forms.RecordingHelp
+        Dim Folder As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        Dim Made() As String = {"SSM.ini", "ultravnc.ini", "RC4.key", "WIN8/ultravnc.ini", "WIN8/RC4.key", "new_rc4.key"}
+        mono_runtime_set_main_args(1, {Path.Combine(Folder, "SSMTSetupApplication.exe")})
+        Module1.DefaultLanguage = "ENGLISH"
+        Module1.WinVerNo = 8
+        Module1.ScaleW = Form.Width / 812   ' as ComputerList_Load sets them
+        Module1.ScaleH = Form.Height / 768
+        Module1.saverep = Path.Combine(Path.GetTempPath(), "ssmt-uvnc-" & Guid.NewGuid.ToString("N")) & "/"
+        Directory.CreateDirectory(Module1.saverep & "Profiles")
+        Form.Process_UVNC_Settings.StartInfo.FileName = Application.StartupPath & "\uvnc_settings.exe"   ' as ComputerList_Load sets it
+        Try
+            Dim Asked As List(Of String) = Answering(
+                Sub()
+                    Run(Form, "Button_UVNC_Click", Nothing, EventArgs.Empty)
+                    WaitFor(Function() Form.UVNCSet)
+                    Help.Button_UVNCNext1.PerformClick()
+                    Process.Start("xdotool", "key --window " & Form.UVNCWindow.HWnd.ToString & " g").WaitForExit()
+                    WaitFor(Function() File.Exists(Path.Combine(Folder, "new_rc4.key")))
+                    Help.Button_UVNCNext2.PerformClick()
+                    Help.Button_UVNCNext3.PerformClick()
+                End Sub)
+            Assert.Equal({Module1.GetText(80)}, Asked)
+            Assert.True(Form.Process_UVNC_Settings.WaitForExit(5000))
+            Dim Key() As Byte = File.ReadAllBytes(Path.Combine(Folder, "RC4.key"))
+            Assert.Equal(Key, File.ReadAllBytes(Module1.saverep & "Profiles/user2.dat"))
+            Assert.Equal(Key, File.ReadAllBytes(Path.Combine(Folder, "WIN8/RC4.key")))
+            Dim Plugin As String = New IniFile(Application.StartupPath & "\ultravnc.ini").GetString("admin", "DSMPlugin", "")
+            Assert.NotEqual("", Plugin)
+            Assert.Equal(Plugin, New IniFile(Application.StartupPath & "\SSM.ini").GetString("Settings", "EncryptionFile", Nothing))
+        Finally
+            If Not Form.Process_UVNC_Settings.HasExited Then Form.Process_UVNC_Settings.Kill()
+            If Not Help.IsDisposed Then Help.Close()
+            Directory.Delete(Module1.saverep, True)
+            For Each Name As String In Made
+                File.Delete(Path.Combine(Folder, Name))
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SoundSetUpWritesTheLevelDeviceWindowAndIntercomType()
         Dim Setup As Volume_Setup = Global.SSMTSetup_Application.My.MyProject.Forms.Volume_Setup
-        Dim Stand As String = Path.Combine(Path.GetTempPath(), "ssmt-vol-" & Guid.NewGuid.ToString("N"))
         Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
         Dim Vol As String = Path.Combine(Application.StartupPath, "MWA_vol.ini")
         Module1.DefaultLanguage = "ENGLISH"
@@ -181,10 +240,8 @@ Public Class SetupTests
         Dim Form As New ComputerList
         Module1.ScaleW = Form.Width / 812   ' as ComputerList_Load sets them
         Module1.ScaleH = Form.Height / 768
-        ' An X window program under the name the code starts stands in for the Windows sound window.
-        Directory.CreateDirectory(Stand)
-        File.Copy("/usr/bin/xmessage", Path.Combine(Stand, "rundll32.exe"))
-        Environment.SetEnvironmentVariable("PATH", Stand & ":" & OldPath)
+        ' The build puts the stand-ins (rundll32.exe) beside the tests.
+        Environment.SetEnvironmentVariable("PATH", AppDomain.CurrentDomain.BaseDirectory & ":" & OldPath)
         File.Delete(Vol)
         Try
             Dim Texts() As String = {Module1.GetVolText(19), Module1.GetVolText(17), Module1.GetVolText(18)}
@@ -209,11 +266,11 @@ Public Class SetupTests
             Dim MWAini As New IniFile(Application.StartupPath & "\MWA_vol.ini")
             Assert.Equal("7", MWAini.GetString("Volume", "InputVol", Nothing))
             Assert.Equal("", MWAini.GetString("Volume", "DeviceMic", "none"))
+            Assert.NotEqual("", Title)
             Assert.Equal(Title, MWAini.GetString("Volume", "VolWindowName", Nothing))
             Assert.Equal("3", MWAini.GetString("Volume", "IntercomType", Nothing))
         Finally
             Environment.SetEnvironmentVariable("PATH", OldPath)
-            Directory.Delete(Stand, True)
             File.Delete(Vol)
             If Not Setup.Process_VolWindow.HasExited Then Setup.Process_VolWindow.Kill()
         End Try
