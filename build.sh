@@ -18,7 +18,8 @@ for part in $parts; do
   done
   for proj in "$part"/test/*.??proj; do
     dll="$(dirname "$proj")/bin/Debug/net48/$(basename "${proj%.*}").dll"
-    out="$(mono "$runner" "$dll" -noshadow 2>&1)" || status=1
+    # The program stand-ins beside the tests are on PATH, as in the README's start commands.
+    out="$(PATH="$(cd "$(dirname "$dll")" && pwd):$PATH" mono "$runner" "$dll" -noshadow 2>&1)" || status=1
     echo "$out"
     summary="$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' <<<"$out" | tail -1)"
     read -r total errors fails skips < <(grep -oE '[0-9]+' <<<"$summary" | tr '\n' ' ')

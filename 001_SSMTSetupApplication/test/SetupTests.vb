@@ -233,15 +233,12 @@ Public Class SetupTests
     <Fact>
     Public Sub SoundSetUpWritesTheLevelDeviceWindowAndIntercomType()
         Dim Setup As Volume_Setup = Global.SSMTSetup_Application.My.MyProject.Forms.Volume_Setup
-        Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
         Dim Vol As String = Path.Combine(Application.StartupPath, "MWA_vol.ini")
         Module1.DefaultLanguage = "ENGLISH"
         Module1.WinVerNo = 8
         Dim Form As New ComputerList
         Module1.ScaleW = Form.Width / 812   ' as ComputerList_Load sets them
         Module1.ScaleH = Form.Height / 768
-        ' The build puts the stand-ins (rundll32.exe) beside the tests.
-        Environment.SetEnvironmentVariable("PATH", AppDomain.CurrentDomain.BaseDirectory & ":" & OldPath)
         File.Delete(Vol)
         Try
             Dim Texts() As String = {Module1.GetVolText(19), Module1.GetVolText(17), Module1.GetVolText(18)}
@@ -270,7 +267,6 @@ Public Class SetupTests
             Assert.Equal(Title, MWAini.GetString("Volume", "VolWindowName", Nothing))
             Assert.Equal("3", MWAini.GetString("Volume", "IntercomType", Nothing))
         Finally
-            Environment.SetEnvironmentVariable("PATH", OldPath)
             File.Delete(Vol)
             If Not Setup.Process_VolWindow.HasExited Then Setup.Process_VolWindow.Kill()
         End Try

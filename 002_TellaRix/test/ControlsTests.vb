@@ -176,7 +176,7 @@ Public Class ControlsTests
 
     ' Closing the splash runs the device check: a DeviceMic that the first input device does not match (no
     ' device at all included) opens the sound window, names the device and that window (text 54) and closes.
-    <Fact(Skip:="needs rundll32.exe (the sound window) on PATH")>
+    <Fact>
     Public Sub ClosingTheSplashChecksTheInputDevice()
         WinVerNo = 7
         Dim Texts = Answering(Sub()
@@ -185,6 +185,7 @@ Public Class ControlsTests
                                   Raise(TellaRix.My.MyProject.Forms.IntercomInfo.Label_ClickToStart, "OnClick")
                                   Until(Function() cc.IsDisposed)
                               End Sub)
+        cc.Process_Win7Record.Kill()
         Assert.Equal(GetText(54).Replace("$", "No such microphone...").Replace("£", "Sound"), Texts.Single())
         Assert.True(cc.IsDisposed)
     End Sub
