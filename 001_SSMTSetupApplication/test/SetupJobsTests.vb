@@ -36,7 +36,7 @@ Public Class SetupJobsTests
 
     ' Answers each question in turn: types the reply where a text is asked, clicks the button that
     ' reads the reply, else the first; returns the questions.
-    Private Shared Function Answering(ByVal Action As Action, ByVal ParamArray Replies() As String) As List(Of String)
+    Friend Shared Function Answering(ByVal Action As Action, ByVal ParamArray Replies() As String) As List(Of String)
         Dim Asked As New List(Of String)
         Using Clicker As New Timer With {.Interval = 50}
             AddHandler Clicker.Tick, Sub()

@@ -21,25 +21,6 @@ Public Class SetupTests
         Return GetType(ComputerList).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Form, Args)
     End Function
 
-    ''' <summary>
-    ''' Answers each question the code asks with its first button, and returns the questions.
-    ''' </summary>
-    Private Shared Function Answering(ByVal Action As Action) As List(Of String)
-        Dim Asked As New List(Of String)
-        Using Clicker As New System.Windows.Forms.Timer With {.Interval = 50}
-            AddHandler Clicker.Tick, Sub()
-                                         If Module1.Dialogue.Visible Then
-                                             Asked.Add(Module1.Dialogue.Label1.Text)
-                                             Module1.Dialogue.Button1.PerformClick()
-                                         End If
-                                     End Sub
-            Clicker.Start()
-            Action()
-        End Using
-        Application.DoEvents()
-        Return Asked
-    End Function
-
     <DllImport("__Internal")>
     Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
     End Function
@@ -59,13 +40,13 @@ Public Class SetupTests
         Try
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
             Dim Form As New ComputerList
-            Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ComputerList_Load", Nothing, EventArgs.Empty))
+            Dim Asked As List(Of String) = SetupJobsTests.Answering(Sub() Run(Form, "ComputerList_Load", Nothing, EventArgs.Empty))
             Assert.Equal("FRANÇAIS", Module1.DefaultLanguage)
             ' Outside the install folder the program says so and closes.
             Assert.Equal({Module1.GetText(90).Replace("$", Application.StartupPath)}, Asked)
             Assert.True(Form.IsDisposed)
             File.WriteAllText(Ini, "[Settings]" & vbCrLf & "DefaultLanguage=DEUTSCH" & vbCrLf)
-            Answering(Sub() Run(New ComputerList, "ComputerList_Load", Nothing, EventArgs.Empty))
+            SetupJobsTests.Answering(Sub() Run(New ComputerList, "ComputerList_Load", Nothing, EventArgs.Empty))
             Assert.Equal("DEUTSCH", Module1.DefaultLanguage)
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = Culture
@@ -111,7 +92,7 @@ Public Class SetupTests
             Lines(5) = "ZZZZZZZZ"
             Lines(20) = Module1.psEncrypt("0", CStr(Form.ListBoxCode4.Items(6)))
             File.WriteAllText(Module1.saverep & "SSM.clf", String.Join(vbCrLf, Lines))
-            Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ReadLicense"))
+            Dim Asked As List(Of String) = SetupJobsTests.Answering(Sub() Run(Form, "ReadLicense"))
             Assert.Equal({Module1.GetText(74)}, Asked)
             Assert.True(Form.IsDisposed)
         Finally
@@ -126,7 +107,7 @@ Public Class SetupTests
         Module1.DefaultLanguage = "ENGLISH"
         Form.ListBox2.Items.AddRange(New Object() {"PC02", "PC01"})
         Try
-            Answering(Sub() Run(Form, "ButtonCreateList_Click", Nothing, EventArgs.Empty))
+            SetupJobsTests.Answering(Sub() Run(Form, "ButtonCreateList_Click", Nothing, EventArgs.Empty))
             Assert.Equal(New String() {"PC01", "PC02"}, File.ReadAllLines(List))
             Assert.Equal("Yes", New IniFile(Application.StartupPath & "\SSM.ini").GetString("Settings", "ListDone", Nothing))
         Finally
@@ -143,7 +124,7 @@ Public Class SetupTests
             Form.ListBox1.Items.Add("PC" & i)
         Next
         Form.ListBox2.Items.Add("PC3")
-        Dim Asked As List(Of String) = Answering(Sub() Run(Form, "ButtonSelectAll_Click", Nothing, EventArgs.Empty))
+        Dim Asked As List(Of String) = SetupJobsTests.Answering(Sub() Run(Form, "ButtonSelectAll_Click", Nothing, EventArgs.Empty))
         Assert.Equal(40, Form.ListBox2.Items.Count)
         Assert.Equal(40, Form.ListBox2.Items.Cast(Of String).Distinct.Count)
         Assert.Equal({Module1.GetText(52)}, Asked)
@@ -202,7 +183,7 @@ Public Class SetupTests
         Directory.CreateDirectory(Module1.saverep & "Profiles")
         Form.Process_UVNC_Settings.StartInfo.FileName = Application.StartupPath & "\uvnc_settings.exe"   ' as ComputerList_Load sets it
         Try
-            Dim Asked As List(Of String) = Answering(
+            Dim Asked As List(Of String) = SetupJobsTests.Answering(
                 Sub()
                     Run(Form, "Button_UVNC_Click", Nothing, EventArgs.Empty)
                     WaitFor(Function() Form.UVNCSet)
@@ -249,7 +230,7 @@ Public Class SetupTests
                 Threading.Thread.Sleep(20)
             Loop
             Dim Title As String = Setup.VolWindow.Title
-            Dim Asked As List(Of String) = Answering(Sub()
+            Dim Asked As List(Of String) = SetupJobsTests.Answering(Sub()
                                                          Setup.Button_Skip.PerformClick()
                                                          Setup.Button_Fail.PerformClick()
                                                          Setup.TrackBar1.Value = 7

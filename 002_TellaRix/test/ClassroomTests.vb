@@ -15,10 +15,6 @@ Public Class ClassroomTests
     Private ReadOnly cc As ControlCentre
     Private Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    <Runtime.InteropServices.DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
-    End Function
-
     ' As start-up leaves it: PC1 (called) runs the student program (name.ini), OFF not; ME is this PC.
     Public Sub New()
         For Each PC In {"ME", "PC1", "OFF", "machines/PC1"}
@@ -77,18 +73,8 @@ Public Class ClassroomTests
     ' Two Yes: the students are told, then MDC_shutdown.exe (the build's, beside the tests) is started.
     <Fact>
     Public Sub ShutdownTellsTheStudentsThenStartsMdcShutdown()
-        mono_runtime_set_main_args(1, {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TellaRix.exe")})
-        Dim Asked As New List(Of String)
-        Using Answer As New Timer With {.Interval = 50}
-            AddHandler Answer.Tick, Sub()
-                                        If Dialogue.Visible Then
-                                            Asked.Add(Dialogue.Label1.Text)
-                                            Dialogue.Button1.PerformClick()
-                                        End If
-                                    End Sub
-            Answer.Start()
-            Raise(cc.ButtonShutdown, "OnClick")
-        End Using
+        ControlCentreTests.mono_runtime_set_main_args(1, {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TellaRix.exe")})
+        Dim Asked = ControlsTests.Answering(Sub() Raise(cc.ButtonShutdown, "OnClick"))
         Assert.Equal({GetText(21), GetText(24)}, Asked)
         OnlyPC1Gets("shutdown.ini")
     End Sub

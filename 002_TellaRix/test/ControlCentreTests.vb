@@ -13,7 +13,7 @@ Public Class ControlCentreTests
     ' Mono takes Application.StartupPath from the command line; each test points it at a folder of its
     ' own that plays the install folder (SSM.ini, ComputerList.lst, the common folder).
     <DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
+    Friend Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
     End Function
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "tellarix-" & Guid.NewGuid().ToString("N"))

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Runtime.InteropServices
 Imports ManagedWinapi.Windows
 Imports TellaRix
 Imports Xunit
@@ -9,10 +8,6 @@ Imports Xunit
 ' The control centre's own windows and menus: volume, separate audio and video, help, the device check, quitting.
 Public Class ControlsTests
     Implements IDisposable
-
-    <DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
-    End Function
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "tellarix-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly ThisPC As String = MyComputerName
@@ -27,7 +22,7 @@ Public Class ControlsTests
         File.WriteAllText(Student("name.ini"), "Eve")
         File.WriteAllText(Student("IntercomType.ini"), "3")
         File.WriteAllText(Path.Combine(Folder, "MWA_vol.ini"), "[Volume]" & vbCrLf & "DeviceMic=No such microphone" & vbCrLf & "VolWindowName=Sound" & vbCrLf)
-        mono_runtime_set_main_args(1, {Path.Combine(Folder, "TellaRix.exe")})
+        ControlCentreTests.mono_runtime_set_main_args(1, {Path.Combine(Folder, "TellaRix.exe")})
         SSMrep = Folder & "/"
         MyComputerName = "ME"
         ComputerName = "localhost"
@@ -57,7 +52,7 @@ Public Class ControlsTests
         c.GetType().GetMethod(name, Hidden).Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
-    Private Shared Function Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 5) As Boolean
+    Friend Shared Function Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 5) As Boolean
         Dim Limit = Now.AddSeconds(seconds)
         Do Until done() OrElse Now > Limit
             Application.DoEvents()
@@ -67,7 +62,7 @@ Public Class ControlsTests
     End Function
 
     ' Runs what the user does, answering each dialogue with its first button; gives the dialogues' texts.
-    Private Shared Function Answering(ByVal act As Action) As List(Of String)
+    Friend Shared Function Answering(ByVal act As Action) As List(Of String)
         Dim Texts As New List(Of String)
         Using Answer As New Timer With {.Interval = 100}
             AddHandler Answer.Tick, Sub()

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Runtime.InteropServices
 Imports TellaRix
 Imports Xunit
 
@@ -11,17 +10,13 @@ Imports Xunit
 Public Class RemoteViewTests
     Implements IDisposable
 
-    <DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
-    End Function
-
     Private Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     Private ReadOnly Ini As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SSM.ini")
     Private ReadOnly cc As ControlCentre
 
     ' The build folder plays the install folder; SSM.ini holds the password as the setup program stores it.
     Public Sub New()
-        mono_runtime_set_main_args(1, {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TellaRix.exe")})
+        ControlCentreTests.mono_runtime_set_main_args(1, {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TellaRix.exe")})
         Dim Des As New System.Security.Cryptography.DESCryptoServiceProvider With {
             .Key = System.Text.Encoding.ASCII.GetBytes(Left("ENCRYPTION_KEY_PLACEHOLDER", 8)), .IV = {1, 2, 3, 4, 5, 6, 7, 8}}
         Dim Password() As Byte = System.Text.Encoding.UTF8.GetBytes("secret")
@@ -40,30 +35,12 @@ Public Class RemoteViewTests
         File.Delete(Ini)
     End Sub
 
-    Private Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
-        Dim Until = Now.AddSeconds(20)
-        Do Until Done() Or Now > Until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.True(Done())
-    End Sub
-
     ' Clicks the video button and answers each question with its first button until Done; returns the questions.
     Private Function StartTheView(ByVal Done As Func(Of Boolean)) As List(Of String)
-        Dim Asked As New List(Of String)
-        Using Answer As New Timer With {.Interval = 50}
-            AddHandler Answer.Tick, Sub()
-                                        If Dialogue.Visible Then
-                                            Asked.Add(Dialogue.Label1.Text)
-                                            Dialogue.Button1.PerformClick()
-                                        End If
-                                    End Sub
-            Answer.Start()
-            GetType(Control).GetMethod("OnClick", Hidden).Invoke(TellaRix.My.MyProject.Forms.Video.ButtonVideo, {EventArgs.Empty})
-            WaitFor(Done)
-        End Using
-        Return Asked
+        Return ControlsTests.Answering(Sub()
+                                           GetType(Control).GetMethod("OnClick", Hidden).Invoke(TellaRix.My.MyProject.Forms.Video.ButtonVideo, {EventArgs.Empty})
+                                           Assert.True(ControlsTests.Until(Done, 20))
+                                       End Sub)
     End Function
 
     <Fact>
@@ -76,7 +53,7 @@ Public Class RemoteViewTests
                 Assert.Equal(Point.Empty, MyWindow.Location) ' myPos: the viewer opens elsewhere
                 GetType(Control).GetMethod("OnClick", Hidden).Invoke(cc.ButtonCloseWindow, {EventArgs.Empty})
                 Assert.True(cc.Process_VNC.WaitForExit(5000))
-                WaitFor(Function() cc.ListBox_Computers.Enabled)
+                Assert.True(ControlsTests.Until(Function() cc.ListBox_Computers.Enabled, 20))
                 Link.ReceiveTimeout = 5000
                 Assert.Equal(0, Link.GetStream().Read(New Byte(0) {}, 0, 1))
             End Using
