@@ -31,7 +31,7 @@ Partial Public Class ComputerList
         If WinVerNo < 8 Then
             RC4Key = New FileInfo(Application.StartupPath & "\RC4.key")
         Else
-            RC4Key = New FileInfo(Application.StartupPath & "\Win8\RC4.key")
+            RC4Key = New FileInfo(Application.StartupPath & "\WIN8\RC4.key")
         End If
         Dim RC4ClientKey As New FileInfo(saverep & "\Profiles\user2.dat")
         Dim Pw1 As String = VNCKey.GetString("ultravnc", "passwd", Nothing)
