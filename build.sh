@@ -5,7 +5,7 @@ set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG="${LANG:-en_GB.UTF-8}"
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  Xvfb :99 -screen 0 1280x1024x24 -noreset >/dev/null 2>&1 &
   export DISPLAY=:99
   sleep 2
 fi
