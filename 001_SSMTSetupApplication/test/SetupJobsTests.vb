@@ -12,7 +12,7 @@ Public Class SetupJobsTests
     Implements IDisposable
 
     <DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
+    Friend Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
     End Function
 
     Private ReadOnly Args() As String = Environment.GetCommandLineArgs()

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Runtime.InteropServices
 Imports Microsoft.Win32
 Imports SSMTSetup_Application
 Imports Xunit
@@ -19,10 +18,6 @@ Public Class SetupTests
     ''' </summary>
     Private Shared Function Run(ByVal Form As ComputerList, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
         Return GetType(ComputerList).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(Form, Args)
-    End Function
-
-    <DllImport("__Internal")>
-    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv() As String) As Integer
     End Function
 
     Private Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
@@ -139,12 +134,7 @@ Public Class SetupTests
         Environment.SetEnvironmentVariable("SSM_NETWORK_HOSTS", Hosts)
         Try
             Run(Form, "ButtonGetNames_Click", Nothing, EventArgs.Empty)
-            Dim Until As Date = Now.AddSeconds(20)
-            Do While Form.Timer_Progress.Enabled And Now < Until
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
-            Assert.False(Form.Timer_Progress.Enabled)
+            WaitFor(Function() Not Form.Timer_Progress.Enabled)
             Assert.Equal(New String() {"PC01", "PC02"}, Form.ListBox1.Items.Cast(Of String).OrderBy(Function(Name) Name))
         Finally
             Environment.SetEnvironmentVariable("SSM_NETWORK_HOSTS", Nothing)
@@ -174,7 +164,7 @@ Public Class SetupTests
         Dim Help As RecordingHelp = Global.SSMTSetup_Application.My.MyProject.Forms.RecordingHelp
         Dim Folder As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
         Dim Made() As String = {"SSM.ini", "ultravnc.ini", "RC4.key", "WIN8/ultravnc.ini", "WIN8/RC4.key", "new_rc4.key"}
-        mono_runtime_set_main_args(1, {Path.Combine(Folder, "SSMTSetupApplication.exe")})
+        SetupJobsTests.mono_runtime_set_main_args(1, {Path.Combine(Folder, "SSMTSetupApplication.exe")})
         Module1.DefaultLanguage = "ENGLISH"
         Module1.WinVerNo = 8
         Module1.ScaleW = Form.Width / 812   ' as ComputerList_Load sets them
@@ -228,11 +218,7 @@ Public Class SetupTests
         Try
             Dim Texts() As String = {Module1.GetVolText(19), Module1.GetVolText(17), Module1.GetVolText(18)}
             Run(Form, "Button_VolSetup_Click", Nothing, EventArgs.Empty)
-            Dim Until As Date = Now.AddSeconds(20)
-            Do While Setup.VolWindow Is Nothing And Now < Until
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
+            WaitFor(Function() Setup.VolWindow IsNot Nothing)
             Dim Title As String = Setup.VolWindow.Title
             Dim Asked As List(Of String) = SetupJobsTests.Answering(Sub()
                                                          Setup.Button_Skip.PerformClick()

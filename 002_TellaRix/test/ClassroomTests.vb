@@ -43,8 +43,8 @@ Public Class ClassroomTests
     End Function
 
     ' Raises a control's event, and so the handlers the form joins to it.
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        GetType(Control).GetMethod(name, Hidden).Invoke(c, {If(e, EventArgs.Empty)})
+    Friend Shared Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
+        c.GetType().GetMethod(name, Hidden).Invoke(c, {If(e, EventArgs.Empty)})
     End Sub
 
     Private Sub OnlyPC1Gets(ByVal name As String)

@@ -36,23 +36,11 @@ Public Class ControlCentreTests
     Private Function Start(ByVal ssmIni As String, Optional ByVal culture As String = "en-GB") As List(Of String)
         If ssmIni IsNot Nothing Then File.WriteAllText(Path.Combine(Folder, "SSM.ini"), "[Settings]" & vbCrLf & ssmIni & vbCrLf)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
-        Dim Texts As New List(Of String)
-        Dim Answer As New Timer With {.Interval = 100}
-        AddHandler Answer.Tick, Sub()
-                                    If Dialogue.Visible Then
-                                        Texts.Add(Dialogue.Label1.Text)
-                                        Dialogue.Button1.PerformClick()
-                                    End If
-                                End Sub
-        Answer.Start()
         Dim cc = TellaRix.My.MyProject.Forms.ControlCentre
-        cc.Show()
-        Dim Until = Now.AddSeconds(10)
-        Do While Not cc.IsDisposed AndAlso Now < Until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Answer.Stop()
+        Dim Texts = ControlsTests.Answering(Sub()
+                                                cc.Show()
+                                                ControlsTests.Until(Function() cc.IsDisposed, 10)
+                                            End Sub)
         Assert.True(cc.IsDisposed, "the control centre did not close")
         Return Texts
     End Function

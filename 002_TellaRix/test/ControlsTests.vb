@@ -48,10 +48,6 @@ Public Class ControlsTests
         Return Path.Combine(Folder, "localhost", name)
     End Function
 
-    Private Shared Sub Raise(ByVal c As Object, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        c.GetType().GetMethod(name, Hidden).Invoke(c, {If(e, EventArgs.Empty)})
-    End Sub
-
     Friend Shared Function Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 5) As Boolean
         Dim Limit = Now.AddSeconds(seconds)
         Do Until done() OrElse Now > Limit
@@ -76,12 +72,12 @@ Public Class ControlsTests
 
     <Fact>
     Public Sub TheVolumeWindowTogglesAndItsLevelsReachDmmVolume()
-        Raise(cc.ButtonVolume, "OnClick")
+        ClassroomTests.Raise(cc.ButtonVolume, "OnClick")
         Dim Volume = TellaRix.My.MyProject.Forms.Volume_Controls
         Assert.True(Volume.Visible)
         Assert.Equal("Sound", Volume.Button_SoundWindow.Text)
         Volume.TrackBar_Speaker.Value = 40
-        Raise(Volume.TrackBar_Speaker, "OnScroll")
+        ClassroomTests.Raise(Volume.TrackBar_Speaker, "OnScroll")
         Assert.Equal(40, dmm_GetVolume(0))
         cc.ShowVolume.PerformClick()
         Assert.False(Volume.Visible)
@@ -102,7 +98,7 @@ Public Class ControlsTests
         StudentPC.Start()
         Try
             cc.ListBox_Computers.SelectedIndex = 1
-            Raise(cc.ListBox_Computers, "OnClick")
+            ClassroomTests.Raise(cc.ListBox_Computers, "OnClick")
             Using Link = StudentPC.AcceptTcpClient()
                 Link.GetStream().Write(New Byte() {1, 2, 3, 4}, 0, 4)
                 Assert.True(Until(Function() cc.ButtonCloseWindow.Enabled))
@@ -114,7 +110,7 @@ Public Class ControlsTests
                     Viewer.Show()
                     MyWindow = New SystemWindow(Viewer.Handle)
                     Video.ButtonVideoOff.Show()
-                    Raise(Video.ButtonVideoOff, "OnClick")
+                    ClassroomTests.Raise(Video.ButtonVideoOff, "OnClick")
                     Assert.True(Until(Function() Viewer.IsDisposed))
                 End Using
                 Assert.False(Video.ButtonVideoOff.Visible)
@@ -139,7 +135,7 @@ Public Class ControlsTests
         Try
             cc.ListBox_Computers.SelectedIndex = 1
             Dim Texts = Answering(Sub()
-                                      Raise(cc.ListBox_Computers, "OnClick")
+                                      ClassroomTests.Raise(cc.ListBox_Computers, "OnClick")
                                       Until(Function() Not File.Exists(Student("name.ini")), 15)
                                   End Sub)
             Assert.Equal("AudioQuery No audio is coming from this student's computer. Give up?", Texts.Single())
@@ -162,10 +158,10 @@ Public Class ControlsTests
         Assert.True(TellaRix.My.MyProject.Forms.IntercomInfo.Panel_Splash.Visible)
         ' The form stays hidden (no start-up), so the hint's own visibility is read: Mono's is_visible.
         Dim Shown = Function(c As Control) CBool(GetType(Control).GetField("is_visible", Hidden).GetValue(c))
-        Raise(cc.ButtonCall, "OnMouseEnter")
+        ClassroomTests.Raise(cc.ButtonCall, "OnMouseEnter")
         Assert.True(Shown(cc.Instructions) And Shown(cc.Shadow))
         Assert.Equal(GetText(29), cc.Instructions.Text)
-        Raise(cc.Label_Microphone, "OnMouseEnter")
+        ClassroomTests.Raise(cc.Label_Microphone, "OnMouseEnter")
         Assert.False(Shown(cc.Instructions) Or Shown(cc.Shadow))
     End Sub
 
@@ -177,7 +173,7 @@ Public Class ControlsTests
         Dim Texts = Answering(Sub()
                                   cc.Timer_ShowSplash.Start()
                                   Assert.True(Until(Function() TellaRix.My.MyProject.Forms.IntercomInfo.Visible))
-                                  Raise(TellaRix.My.MyProject.Forms.IntercomInfo.Label_ClickToStart, "OnClick")
+                                  ClassroomTests.Raise(TellaRix.My.MyProject.Forms.IntercomInfo.Label_ClickToStart, "OnClick")
                                   Until(Function() cc.IsDisposed)
                               End Sub)
         cc.Process_Win7Record.Kill()
@@ -191,12 +187,12 @@ Public Class ControlsTests
     <InlineData(False)>
     Public Sub QuittingPutsTheStudentBackToMixOnce(ByVal quitButton As Boolean)
         GetType(ControlCentre).GetField("IntercomType", Hidden).SetValue(cc, CByte(4))
-        Raise(cc.ButtonIntercom, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        ClassroomTests.Raise(cc.ButtonIntercom, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Dim Writes = 0, Window As New SystemWindow(cc.Handle)
         Using Watcher As New FileSystemWatcher(Path.Combine(Folder, "localhost"), "setmix.ini") With {.EnableRaisingEvents = True}
             AddHandler Watcher.Created, Sub() Threading.Interlocked.Increment(Writes)
             If quitButton Then
-                Raise(cc.ButtonQuit, "OnClick")
+                ClassroomTests.Raise(cc.ButtonQuit, "OnClick")
             Else
                 Window.SendClose()
             End If

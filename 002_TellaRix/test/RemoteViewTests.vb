@@ -38,7 +38,7 @@ Public Class RemoteViewTests
     ' Clicks the video button and answers each question with its first button until Done; returns the questions.
     Private Function StartTheView(ByVal Done As Func(Of Boolean)) As List(Of String)
         Return ControlsTests.Answering(Sub()
-                                           GetType(Control).GetMethod("OnClick", Hidden).Invoke(TellaRix.My.MyProject.Forms.Video.ButtonVideo, {EventArgs.Empty})
+                                           ClassroomTests.Raise(TellaRix.My.MyProject.Forms.Video.ButtonVideo, "OnClick")
                                            Assert.True(ControlsTests.Until(Done, 20))
                                        End Sub)
     End Function
@@ -51,7 +51,7 @@ Public Class RemoteViewTests
             Assert.Empty(StartTheView(Function() cc.ButtonCloseWindow.Enabled))
             Using Link = Student.AcceptTcpClient()
                 Assert.Equal(Point.Empty, MyWindow.Location) ' myPos: the viewer opens elsewhere
-                GetType(Control).GetMethod("OnClick", Hidden).Invoke(cc.ButtonCloseWindow, {EventArgs.Empty})
+                ClassroomTests.Raise(cc.ButtonCloseWindow, "OnClick")
                 Assert.True(cc.Process_VNC.WaitForExit(5000))
                 Assert.True(ControlsTests.Until(Function() cc.ListBox_Computers.Enabled, 20))
                 Link.ReceiveTimeout = 5000
