@@ -70,13 +70,17 @@ Partial Class ControlCentre
         MDCcommand = MDCrep & "machines\" & ComputerName & "\" & TheCmd & ".ini"
         LineToWrite = ""
         Finished = False
-        ' Returns only once the file exists. Write errors are ignored and retried every 100 ms, so
-        ' the caller waits for as long as the path stays unreachable.
+        ' Returns once the file exists, or at once when the folder is missing or unwritable. Other
+        ' write errors are ignored and retried every 100 ms.
         While Finished = False
             Try
                 FileToWrite = New StreamWriter(MDCcommand)
                 FileToWrite.Write(LineToWrite)
                 FileToWrite.Close()
+            Catch ex As DirectoryNotFoundException
+                Exit Sub
+            Catch ex As UnauthorizedAccessException
+                Exit Sub
             Catch ex As Exception
             End Try
             If File.Exists(MDCcommand) Then
@@ -201,7 +205,7 @@ Partial Class ControlCentre
             End If
 
             'Check for the .clf file on the network
-            If File.Exists(SSMrep & "SSM.clf") = False And File.Exists(Application.StartupPath & "\SSM.clf") = True Then
+            If Me.Opacity > 0 And File.Exists(SSMrep & "SSM.clf") = False And File.Exists(Application.StartupPath & "\SSM.clf") = True Then
                 File.Copy(Application.StartupPath & "\SSM.clf", SSMrep & "SSM.clf")
                 File.SetAttributes(SSMrep & "SSM.clf", FileAttributes.ReadOnly)
             End If

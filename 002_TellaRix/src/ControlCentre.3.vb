@@ -587,6 +587,7 @@ Partial Class ControlCentre
 
     Private Sub ControlCentre_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
         Video.Left = Me.Left - Video.Width
+        Video.Top = Me.Top
     End Sub
 
     Private Sub SeparateOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparateOff.Click

@@ -510,7 +510,7 @@ Partial Friend Class ControlCentre
     End Sub
     Private Sub ButtonIntercom_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ButtonIntercom.MouseUp
         If IntercomType = 3 Then
-            WriteThisFile(SSMrep & ComputerName & "\setmic.ini", "          ")
+            WriteThisFile(SSMrep & ComputerName & "\stopmic.ini", "          ")
             LightOn.Hide()
             Label_Microphone.Text = GetText(10)
             WaveIn.SetVolume(-1, 0)

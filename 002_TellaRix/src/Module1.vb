@@ -52,14 +52,19 @@ Module Module1
         Contents = ""
         Completed = False
 
-        ' This blocks the calling thread, checking every 100 ms, until the file exists. Write
-        ' errors are swallowed, and a file that already exists ends the loop at once.
+        ' This blocks the calling thread, checking every 100 ms, until the file exists. A missing
+        ' or unwritable folder ends it at once; other write errors are swallowed and retried, and
+        ' a file that already exists ends the loop at once.
         While Not Completed
 
             Try
                 oWrite = New StreamWriter(IniFilename)
                 oWrite.Write(Contents)
                 oWrite.Close()
+            Catch e As DirectoryNotFoundException
+                Exit Sub
+            Catch e As UnauthorizedAccessException
+                Exit Sub
             Catch e As Exception
             End Try
 

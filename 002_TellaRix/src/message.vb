@@ -156,9 +156,11 @@ Public Class message
 
             ' Saves
             Try
-                ' A failed save is ignored, and the message is still added to the conversation.
+                ' A failed save ends here: the message stays in the box and is not added to the
+                ' conversation.
                 Me.TextMessage.SaveFile(Module1.SSMrep & Module1.ComputerName & "\msgout.rtf")
             Catch ex As Exception
+                Exit Sub
             End Try
             TextMessage.Text = Nothing
 

@@ -62,6 +62,8 @@ Public Class ClassroomTests
         Assert.True(Task.Run(Sub() Raise(cc.ButtonPause, "OnClick")).Wait(5000))
         Assert.True(Task.Run(Sub() Raise(cc.ButtonPlay, "OnClick")).Wait(5000))
         Assert.True(File.Exists(Student("pause.ini", "machines/PC1")) And File.Exists(Student("restart.ini", "machines/PC1")))
+        ComputerName = "OFF" ' no machines/OFF folder: the command is dropped, not waited for
+        Assert.True(Task.Run(Sub() Raise(cc.ButtonPause, "OnClick")).Wait(5000))
     End Sub
 
     <Fact>
@@ -88,9 +90,15 @@ Public Class ClassroomTests
         Assert.True(File.Exists(Student("setmix.ini")))
     End Sub
 
-    ' Type 3 (push-to-talk): a button other than the left one stops the microphone.
+    ' Type 3 (push-to-talk): the left button puts the student on the microphone while held; letting go
+    ' or another button stops it.
     <Fact>
-    Public Sub PushToTalkStopsOnTheOtherButton()
+    Public Sub PushToTalkStopsOnReleaseAndOnTheOtherButton()
+        Intercom(3, MouseButtons.Left)
+        Assert.True(File.Exists(Student("setmic.ini")))
+        Raise(cc.ButtonIntercom, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.True(File.Exists(Student("stopmic.ini")))
+        File.Delete(Student("stopmic.ini"))
         Intercom(3, MouseButtons.Right)
         Assert.True(File.Exists(Student("stopmic.ini")))
     End Sub
@@ -112,6 +120,9 @@ Public Class ClassroomTests
         Assert.EndsWith(vbCrLf & "Eve: Hi there", Chat.TextConversation.Text)
         Chat.Close()
         Assert.True(File.Exists(Student("msgover.ini")))
+        ComputerName = "GONE" ' no folder: closing does not wait for msgover.ini
+        Dim Other As New message
+        Assert.True(Task.Run(Sub() Raise(Other, "OnFormClosing", New FormClosingEventArgs(CloseReason.UserClosing, False))).Wait(5000))
     End Sub
 
 End Class

@@ -68,6 +68,14 @@ Public Class ControlCentreTests
         Assert.Equal(GetText(30), Texts.Single())
     End Sub
 
+    ' A common folder that is gone: text 31 and the end of start-up, though there is a licence file to copy.
+    <Fact>
+    Public Sub AMissingCommonFolderShowsText31()
+        File.WriteAllText(Path.Combine(Folder, "SSM.clf"), "")
+        Dim Texts = Start("Registered=1" & vbCrLf & "Common=" & Path.Combine(Folder, "gone") & "/")
+        Assert.Equal(GetText(31), Texts.First())
+    End Sub
+
     ' No licence file: the trial value decides, and one that is missing or unreadable is "invalid".
     <Theory>
     <InlineData(Nothing)>

@@ -94,6 +94,8 @@ Public Class ControlsTests
         Dim Video = TellaRix.My.MyProject.Forms.Video
         cc.SeparateOn.PerformClick()
         Assert.True(File.Exists(Marker) And Video.Visible)
+        cc.Location = New Drawing.Point(cc.Left + 20, cc.Top + 30) ' the video window follows
+        Assert.Equal(New Drawing.Point(cc.Left - Video.Width, cc.Top), Video.Location)
         Dim StudentPC As New TcpListener(IPAddress.Loopback, 17820)
         StudentPC.Start()
         Try
