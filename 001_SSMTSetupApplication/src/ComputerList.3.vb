@@ -106,8 +106,9 @@ Partial Public Class ComputerList
             ' shown again.
             If WinVerNo = 5 And SSMini.GetString("Settings", "SP", Nothing) = Nothing Then
                 Instring = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "CSDVersion", Nothing)
-                ' This keeps the last character of CSDVersion, e.g. "Service Pack 2" gives "2".
-                Instring = Instring.Substring(Instring.Length - 1, 1)
+                ' This keeps the last character of CSDVersion, e.g. "Service Pack 2" gives "2"; with no
+                ' service pack there is no CSDVersion, and Nothing counts as 0.
+                If Instring <> Nothing Then Instring = Instring.Substring(Instring.Length - 1, 1)
                 If Instring = 2 Then
                     ShowRequest(GetText(33), "", "", "", False, 0)
                 ElseIf Instring = 1 Then
@@ -155,14 +156,16 @@ Partial Public Class ComputerList
                     Else
                         SSMini.WriteString("Settings", "Common", Nothing)
                         saverep = Nothing
+                        FirstUse = True
                     End If
+                Else
+                    ' saverep is stored with a trailing backslash, so plain concatenation gives the
+                    ' subfolder paths.
+                    Directory.CreateDirectory(saverep & "Profiles")                 'new Common
+                    Directory.CreateDirectory(saverep & "machines")
+                    Directory.CreateDirectory(saverep & "machines\" & ComputerName)
+                    Sleep(500)
                 End If
-                ' saverep is stored with a trailing backslash, so plain concatenation gives the
-                ' subfolder paths.
-                Directory.CreateDirectory(saverep & "Profiles")                 'new Common
-                Directory.CreateDirectory(saverep & "machines")
-                Directory.CreateDirectory(saverep & "machines\" & ComputerName)
-                Sleep(500)
             End If
 
             ' The licence is copied into the common folder only when it is missing there, and that
@@ -269,6 +272,7 @@ Partial Public Class ComputerList
                                 reg = Microsoft.Win32.Registry.LocalMachine
                                 reg = reg.OpenSubKey("SOFTWARE\\Microsoft\\Windows\CurrentVersion\\Explorer\\Shell Folders")
                                 regDesktop = reg.GetValue("Common Desktop")
+                                reg.Close()
                                 If System.IO.File.Exists(regDesktop & "\Student-Screen-Monitor Teacher Setup.lnk") Then
                                     System.IO.File.Delete(regDesktop & "\Student-Screen-Monitor Teacher Setup.lnk")
                                 End If

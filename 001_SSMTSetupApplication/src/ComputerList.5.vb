@@ -36,16 +36,16 @@ Partial Public Class ComputerList
         Dim RC4ClientKey As New FileInfo(saverep & "\Profiles\user2.dat")
         Dim Pw1 As String = VNCKey.GetString("ultravnc", "passwd", Nothing)
         Dim Pw2 As String = CStr(ReadThisFile(saverep & "\Profiles\user1.dat", False))
-        Pw2 = psDecrypt(Pw2, "ENCRYPTION_KEY_PLACEHOLDER")
+        If Pw2 <> Nothing Then Pw2 = psDecrypt(Pw2, "ENCRYPTION_KEY_PLACEHOLDER")
         ' Keys count as matching when size and last-write time agree; contents are never compared.
-        ' Both FileInfo properties are read, and Length throws if either file is missing.
-        If RC4Key.Length = RC4ClientKey.Length And RC4Key.LastWriteTime = RC4ClientKey.LastWriteTime Then
+        ' A missing client key does not match; Length throws if RC4.key is missing.
+        If RC4ClientKey.Exists AndAlso RC4Key.Length = RC4ClientKey.Length And RC4Key.LastWriteTime = RC4ClientKey.LastWriteTime Then
             DidOK = True
         End If
         ContactAns = CBool(Pw1 = Pw2)
 
         Dim FileTxt As String = CStr(ReadThisFile(saverep & "\Profiles\user3.dat", False))
-        Dim TempList() As String = FileTxt.Split(CChar(";"))
+        Dim TempList() As String = Split(FileTxt, ";")
         Dim SString As String = Nothing
         ' The four branches cover every combination of the two flags, so SString is always set
         ' before use.
