@@ -196,8 +196,8 @@ Public Class SetupTests
             Assert.Equal(Module1.GetText(92), Asked(0))
             Assert.StartsWith(Module1.GetVolText(131).Split("."c)(0).Trim, Asked(1))
             ' A profile not made yet (no key, password or user): the check finds that neither matches.
-            For Each Made1 As String In Directory.GetFiles(Module1.saverep & "Profiles")
-                File.Delete(Made1)
+            For Each ProfileFile As String In Directory.GetFiles(Module1.saverep & "Profiles")
+                File.Delete(ProfileFile)
             Next
             Asked = SetupJobsTests.Answering(Sub() Run(Form, "Button_UVNC_Click", Nothing, EventArgs.Empty))
             Assert.StartsWith(Module1.GetVolText(134).Split("."c)(0).Trim, Asked(1))
