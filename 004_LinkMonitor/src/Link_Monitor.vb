@@ -16,7 +16,7 @@ Public Class Link_Monitor
 
     Private Sub TimerUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUpdate.Tick
 
-        Dim ArrayXML() As String
+        Dim ArrayStatus() As String
 
         ' The caption carries the status as "message;count". Without a ';' the window is only made
         ' transparent.
@@ -26,12 +26,12 @@ Public Class Link_Monitor
                     Me.Opacity = 0
                 End If
             Case Else
-                ArrayXML = Me.Text.Split(CChar(";"))
+                ArrayStatus = Me.Text.Split(CChar(";"))
                 TimerProgress.Start()
-                Label_Progress.Text = ArrayXML(0).Trim()
+                Label_Progress.Text = ArrayStatus(0).Trim()
                 ' The trimmed count text is converted to a number here, so it must be numeric.
                 ' Counts above 3 turn all three labels red.
-                If ArrayXML(1).Trim() > 3 Then
+                If ArrayStatus(1).Trim() > 3 Then
                     Label_Progress.ForeColor = Color.Red
                     Label_Attempts.ForeColor = Color.Red
                     Label_Total.ForeColor = Color.Red
@@ -41,7 +41,7 @@ Public Class Link_Monitor
                     Label_Total.ForeColor = Color.Black
                     ' A count of 0 resets the caption to a value without ';'. This keeps the
                     ' window hidden on later ticks until a new status arrives.
-                    If ArrayXML(1).Trim() = 0 Then
+                    If ArrayStatus(1).Trim() = 0 Then
                         Me.Text = "Ixnelin Link ..."
                         Me.Opacity = 0
                         Label_Attempts.Text = "0"
@@ -51,13 +51,13 @@ Public Class Link_Monitor
                 End If
 
                 ' Two-digit counts move 5 px left so they stay clear of "/ 10" at x=278.
-                If ArrayXML(1).Trim() < 10 Then
+                If ArrayStatus(1).Trim() < 10 Then
                     Label_Attempts.Left = 268
                 Else
                     Label_Attempts.Left = 263
                 End If
 
-                Label_Attempts.Text = ArrayXML(1).Trim()
+                Label_Attempts.Text = ArrayStatus(1).Trim()
 
                 ' This runs only when the window goes from hidden to shown, so focus is not taken
                 ' on every 500 ms tick.
