@@ -1,6 +1,6 @@
 /* Stand-in for the Windows DLLs that the suite declares and calls (kernel32, user32, mpr,
-   dmm_volume), which cannot be had under Mono. Each assembly's .config maps those DLL names here
-   with a dllmap; Mono looks up each entry point by its exact name.
+   dmm_volume, winmm), which cannot be had under Mono. Each assembly's .config maps those DLL names
+   here with a dllmap; Mono looks up each entry point by its exact name.
 
    kernel32: GetPrivateProfileStringA, GetPrivateProfileIntA, WritePrivateProfileStringA - a real
      INI file reader and writer with the Windows rules (names without regard to case, defaults,
