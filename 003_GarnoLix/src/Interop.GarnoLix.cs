@@ -5,11 +5,11 @@ namespace GarnoLix
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// Dispatch-only event source (InterfaceType 2 is InterfaceIsIDispatch): the component raises
+    /// Dispatch-only event source: the component raises
     /// these by DispId, so each method's DispId must stay as declared or the event reaches no
     /// handler.
     /// </summary>
-    [ComImport, Guid("1A2B2DB5-6350-46FC-8264-9F40B0708E60"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, Guid("1A2B2DB5-6350-46FC-8264-9F40B0708E60"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IvcproIPReceiverEvents
     {
         [DispId(0xc9), MethodImpl(MethodImplOptions.InternalCall)]
@@ -45,7 +45,7 @@ namespace GarnoLix
     /// No InterfaceType is given, so the default dual layout applies: methods are also called
     /// through the vtable, and their declared order must match the native interface.
     /// </summary>
-    [Guid("ABC55889-0F46-4D94-9E9D-FAFA36784FA5"), ComImport, TypeLibType((short) 0x1040)]
+    [Guid("ABC55889-0F46-4D94-9E9D-FAFA36784FA5"), ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproIPReceiverX
     {
         [DispId(0x14d), MethodImpl(MethodImplOptions.InternalCall)]
@@ -73,7 +73,7 @@ namespace GarnoLix
     /// This interface shares DispIds with the receiver for asConsumer and getStreamInfo, but its
     /// own vtable order differs, so each interface must keep its own member order.
     /// </summary>
-    [Guid("BD102009-C616-48E4-A216-7674B85EA186"), TypeLibType((short) 0x1040), ComImport]
+    [Guid("BD102009-C616-48E4-A216-7674B85EA186"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), ComImport]
     public interface IvcproIPTransmitterX
     {
         [DispId(0x14f), MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.BStr)]
@@ -102,7 +102,7 @@ namespace GarnoLix
         string getFormatSDP([In] int Index, [In] int bitrate, [In, MarshalAs(UnmanagedType.BStr)] string ip, [In] int TTL, out int payload, out int sampleRate, out int numChannels);
     }
 
-    [Guid("85D31F21-26A0-4483-BACA-D48340FD68AB"), TypeLibType((short) 0x1040), ComImport]
+    [Guid("85D31F21-26A0-4483-BACA-D48340FD68AB"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), ComImport]
     public interface IvcproIpBroadcastClientX
     {
         /// <summary>
@@ -119,7 +119,7 @@ namespace GarnoLix
         string asConsumer();
     }
 
-    [Guid("5197CF1C-D09D-42E6-9CF7-582A05ED9F65"), ComImport, TypeLibType((short) 0x1040)]
+    [Guid("5197CF1C-D09D-42E6-9CF7-582A05ED9F65"), ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproIpBroadcastServerX
     {
         /// <summary>
@@ -140,7 +140,7 @@ namespace GarnoLix
     /// Client event DispIds start at 0xc9 like the receiver's, but map to different events, since a
     /// DispId only means something within its own interface.
     /// </summary>
-    [Guid("A34F8190-C6E3-4017-A094-AF7ABDB00A71"), TypeLibType((short) 0x1000), ComImport, InterfaceType((short) 2)]
+    [Guid("A34F8190-C6E3-4017-A094-AF7ABDB00A71"), TypeLibType(TypeLibTypeFlags.FDispatchable), ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IvcproIpClientEvents
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0xc9)]
@@ -165,7 +165,7 @@ namespace GarnoLix
     [ComVisible(false)]
     public delegate void IvcproIpClientEvents_OnReceiveTextEventHandler([In] int ConnId, [In, MarshalAs(UnmanagedType.BStr)] string Text);
 
-    [ComImport, Guid("A4F7EA27-6520-4933-A035-167675AD0890"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("A4F7EA27-6520-4933-A035-167675AD0890"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproIpClientX
     {
         /// <summary>
@@ -186,7 +186,7 @@ namespace GarnoLix
         string asConsumer();
     }
 
-    [TypeLibType((short) 0x1000), Guid("A23175FC-C3E8-4AA3-B1F3-4028ECC8164E"), InterfaceType((short) 2), ComImport]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("A23175FC-C3E8-4AA3-B1F3-4028ECC8164E"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), ComImport]
     public interface IvcproIpServerEvents
     {
         [DispId(0xc9), MethodImpl(MethodImplOptions.InternalCall)]
@@ -223,7 +223,7 @@ namespace GarnoLix
     [ComVisible(false)]
     public delegate void IvcproIpServerEvents_OnReceiveTextEventHandler([In] int ConnId, [In, MarshalAs(UnmanagedType.BStr)] string Text);
 
-    [ComImport, Guid("1980463B-94B4-4805-BBA7-8ECEA83A7DB1"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("1980463B-94B4-4805-BBA7-8ECEA83A7DB1"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproIpServerX
     {
         [DispId(0xd1), MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Struct)]
@@ -253,7 +253,7 @@ namespace GarnoLix
         string asConsumer();
     }
 
-    [ComImport, Guid("FCBBA6D7-7B68-431E-B0CE-BA5BFFD54B4C"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, Guid("FCBBA6D7-7B68-431E-B0CE-BA5BFFD54B4C"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IvcproMediaGateEvents
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0xc9)]
@@ -282,7 +282,7 @@ namespace GarnoLix
     [ComVisible(false)]
     public delegate void IvcproMediaGateEvents_OnReceiveTextEventHandler([In] int ConnId, [In, MarshalAs(UnmanagedType.BStr)] string Text);
 
-    [ComImport, Guid("9FABB08C-2487-4BD7-95FB-CE23552F3222"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("9FABB08C-2487-4BD7-95FB-CE23552F3222"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproMediaGateX
     {
         [DispId(0xd1), MethodImpl(MethodImplOptions.InternalCall)]

@@ -6,9 +6,9 @@ namespace GarnoLix
 
     /// <summary>
     /// Data source side of a chain: consumers are added to it, and it reads data out to them.
-    /// InterfaceType 1 is InterfaceIsIUnknown, so members are called through the vtable in this order.
+    /// The interface is IUnknown-based, so members are called through the vtable in this order.
     /// </summary>
-    [ComImport, Guid("C89418F3-AB7F-4297-9BAD-544A5B7ED0A7"), InterfaceType((short) 1)]
+    [ComImport, Guid("C89418F3-AB7F-4297-9BAD-544A5B7ED0A7"), InterfaceType(ComInterfaceType.InterfaceIsIUnknown)]
     public interface IvcproProvider
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
@@ -26,7 +26,7 @@ namespace GarnoLix
     /// <summary>
     /// Data sink side of a chain: providers are added to it, and they write data into it.
     /// </summary>
-    [ComImport, Guid("49581F4B-0CB9-4466-8097-982D79DEFC56"), InterfaceType((short) 1)]
+    [ComImport, Guid("49581F4B-0CB9-4466-8097-982D79DEFC56"), InterfaceType(ComInterfaceType.InterfaceIsIUnknown)]
     public interface IvcproConsumer
     {
         [MethodImpl(MethodImplOptions.InternalCall)]
@@ -45,7 +45,7 @@ namespace GarnoLix
     /// Default interface of the equalizer: the members of vcproEqualizerXClass that carry DispIds,
     /// in the same order.
     /// </summary>
-    [Guid("4A14713F-B616-4430-8ECE-CAB3FE11B97C"), ComImport, TypeLibType((short) 0x1040)]
+    [Guid("4A14713F-B616-4430-8ECE-CAB3FE11B97C"), ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvcproEqualizerX
     {
         [DispId(0xd3), MethodImpl(MethodImplOptions.InternalCall)][return: MarshalAs(UnmanagedType.Struct)]
@@ -73,7 +73,7 @@ namespace GarnoLix
     /// <summary>
     /// Event source of the equalizer, the transmitter and the broadcast client and server.
     /// </summary>
-    [ComImport, Guid("7467CE6B-9A07-4194-B944-5F305F34F1F5"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, Guid("7467CE6B-9A07-4194-B944-5F305F34F1F5"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IvcproBaseEvents
     {
         [DispId(0xc9), MethodImpl(MethodImplOptions.InternalCall)]
@@ -83,7 +83,7 @@ namespace GarnoLix
     [ComVisible(false)]
     public delegate void IvcproBaseEvents_OnDataAvailableEventHandler();
 
-    [ComImport, Guid("4F723D4D-8A60-4873-90E7-E837BBE017E3"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, Guid("4F723D4D-8A60-4873-90E7-E837BBE017E3"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IvcproConferenceServerEvents
     {
         [DispId(0xc9), MethodImpl(MethodImplOptions.InternalCall)]
@@ -112,13 +112,13 @@ namespace GarnoLix
     /// The .NET events of each source interface; the runtime joins them to the component through
     /// the event provider named here.
     /// </summary>
-    [ComEventInterface(typeof(IvcproBaseEvents), typeof(IvcproBaseEvents_EventProvider)), TypeLibType((short) 0x10), ComVisible(false)]
+    [ComEventInterface(typeof(IvcproBaseEvents), typeof(IvcproBaseEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface IvcproBaseEvents_Event
     {
         event IvcproBaseEvents_OnDataAvailableEventHandler OnDataAvailable;
     }
 
-    [ComEventInterface(typeof(IvcproIPReceiverEvents), typeof(IvcproIPReceiverEvents_EventProvider)), TypeLibType((short) 0x10), ComVisible(false)]
+    [ComEventInterface(typeof(IvcproIPReceiverEvents), typeof(IvcproIPReceiverEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface IvcproIPReceiverEvents_Event
     {
         event IvcproIPReceiverEvents_onTextEventHandler onText;
@@ -126,7 +126,7 @@ namespace GarnoLix
         event IvcproIPReceiverEvents_OnDataAvailableEventHandler OnDataAvailable;
     }
 
-    [ComEventInterface(typeof(IvcproConferenceServerEvents), typeof(IvcproConferenceServerEvents_EventProvider)), TypeLibType((short) 0x10), ComVisible(false)]
+    [ComEventInterface(typeof(IvcproConferenceServerEvents), typeof(IvcproConferenceServerEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface IvcproConferenceServerEvents_Event
     {
         event IvcproConferenceServerEvents_OnReceiveTextEventHandler OnReceiveText;
@@ -135,7 +135,7 @@ namespace GarnoLix
         event IvcproConferenceServerEvents_OnAcceptClientEventHandler OnAcceptClient;
     }
 
-    [ComEventInterface(typeof(IvcproIpClientEvents), typeof(IvcproIpClientEvents_EventProvider)), TypeLibType((short) 0x10), ComVisible(false)]
+    [ComEventInterface(typeof(IvcproIpClientEvents), typeof(IvcproIpClientEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
     public interface IvcproIpClientEvents_Event
     {
         event IvcproIpClientEvents_OnDataAvailableEventHandler OnDataAvailable;
