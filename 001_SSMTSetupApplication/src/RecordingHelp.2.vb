@@ -1,4 +1,0 @@
-Partial Public Class RecordingHelp
-    Inherits System.Windows.Forms.Form
-
-End Class
