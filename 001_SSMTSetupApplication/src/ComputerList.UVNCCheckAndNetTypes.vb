@@ -52,16 +52,16 @@ Partial Public Class ComputerList
         If DidOK = True And ContactAns = True Then
             ' The message is split on periods and needs at least three pieces, or indexing throws.
             ' Text after the third period is dropped.
-            MyText = GetVolText(131, 0, False).split(".")
+            MyText = GetVolText(131, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
         ElseIf DidOK = False And ContactAns = True Then
-            MyText = GetVolText(132, 0, False).split(".")
+            MyText = GetVolText(132, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
         ElseIf DidOK = True And ContactAns = False Then
-            MyText = GetVolText(133, 0, False).split(".")
+            MyText = GetVolText(133, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
         ElseIf DidOK = False And ContactAns = False Then
-            MyText = GetVolText(134, 0, False).split(".")
+            MyText = GetVolText(134, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
         End If
 
