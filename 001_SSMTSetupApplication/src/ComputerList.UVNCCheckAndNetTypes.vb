@@ -42,7 +42,7 @@ Partial Public Class ComputerList
         If RC4ClientKey.Exists AndAlso RC4Key.Length = RC4ClientKey.Length And RC4Key.LastWriteTime = RC4ClientKey.LastWriteTime Then
             DidOK = True
         End If
-        ContactAns = CBool(Pw1 = Pw2)
+        ContactAns = (Pw1 = Pw2)
 
         Dim FileTxt As String = CStr(ReadThisFile(saverep & "\Profiles\user3.dat", False))
         Dim TempList() As String = Split(FileTxt, ";")
@@ -68,7 +68,7 @@ Partial Public Class ComputerList
         ' The extra lines are added only when user3.dat has two or more semicolon-separated
         ' fields. Fields past the second are ignored.
         If TempList.Length > 1 Then
-            ShowRequest(CStr(SString & vbNewLine & vbNewLine & GetVolText(137, 0, False) & " " & TempList(0).Trim & vbNewLine & GetVolText(138, 0, False) & TempList(1).Trim), "", "", "", False, 0)
+            ShowRequest(SString & vbNewLine & vbNewLine & GetVolText(137, 0, False) & " " & TempList(0).Trim & vbNewLine & GetVolText(138, 0, False) & TempList(1).Trim, "", "", "", False, 0)
         Else
             ShowRequest(SString, "", "", "", False, 0)
         End If
