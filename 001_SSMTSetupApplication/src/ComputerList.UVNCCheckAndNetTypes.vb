@@ -15,17 +15,17 @@ Partial Public Class ComputerList
         End Using
     End Sub
     Private Sub CheckFiles()
-        Dim ContactAns As Boolean
+        Dim PasswordsMatch As Boolean
         Dim MyText() As String
-        Dim DidOK As Boolean
+        Dim KeysMatch As Boolean
 
         Dim SavedPass As New IniFile(Application.StartupPath & "\SSM.ini")
-        Dim VNCKey As IniFile
+        Dim VNCini As IniFile
         ' Versions 8 and above read their files from the Win8 subfolder.
         If WinVerNo < 8 Then
-            VNCKey = New IniFile(Application.StartupPath & "\ultravnc.ini")
+            VNCini = New IniFile(Application.StartupPath & "\ultravnc.ini")
         Else
-            VNCKey = New IniFile(Application.StartupPath & "\WIN8\ultravnc.ini")
+            VNCini = New IniFile(Application.StartupPath & "\WIN8\ultravnc.ini")
         End If
         Dim RC4Key As FileInfo
         If WinVerNo < 8 Then
@@ -34,33 +34,33 @@ Partial Public Class ComputerList
             RC4Key = New FileInfo(Application.StartupPath & "\WIN8\RC4.key")
         End If
         Dim RC4ClientKey As New FileInfo(saverep & "\Profiles\user2.dat")
-        Dim Pw1 As String = VNCKey.GetString("ultravnc", "passwd", Nothing)
+        Dim Pw1 As String = VNCini.GetString("ultravnc", "passwd", Nothing)
         Dim Pw2 As String = CStr(ReadThisFile(saverep & "\Profiles\user1.dat", False))
         If Pw2 <> Nothing Then Pw2 = psDecrypt(Pw2, "ENCRYPTION_KEY_PLACEHOLDER")
         ' Keys count as matching when size and last-write time agree; contents are never compared.
         ' A missing client key does not match; Length throws if RC4.key is missing.
         If RC4ClientKey.Exists AndAlso RC4Key.Length = RC4ClientKey.Length And RC4Key.LastWriteTime = RC4ClientKey.LastWriteTime Then
-            DidOK = True
+            KeysMatch = True
         End If
-        ContactAns = (Pw1 = Pw2)
+        PasswordsMatch = (Pw1 = Pw2)
 
         Dim FileTxt As String = CStr(ReadThisFile(saverep & "\Profiles\user3.dat", False))
         Dim TempList() As String = Split(FileTxt, ";")
         Dim SString As String = Nothing
         ' The four branches cover every combination of the two flags, so SString is always set
         ' before use.
-        If DidOK = True And ContactAns = True Then
+        If KeysMatch = True And PasswordsMatch = True Then
             ' The message is split on periods and needs at least three pieces, or indexing throws.
             ' Text after the third period is dropped.
             MyText = GetVolText(131, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
-        ElseIf DidOK = False And ContactAns = True Then
+        ElseIf KeysMatch = False And PasswordsMatch = True Then
             MyText = GetVolText(132, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
-        ElseIf DidOK = True And ContactAns = False Then
+        ElseIf KeysMatch = True And PasswordsMatch = False Then
             MyText = GetVolText(133, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
-        ElseIf DidOK = False And ContactAns = False Then
+        ElseIf KeysMatch = False And PasswordsMatch = False Then
             MyText = GetVolText(134, 0, False).Split(".")
             SString = MyText(0).Trim & "." & vbNewLine & vbNewLine & MyText(1).Trim & "." & vbNewLine & vbNewLine & MyText(2).Trim & "."
         End If
