@@ -25,7 +25,6 @@ Partial Public Class ComputerList
     End Sub
     Private Sub ComputerList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Instring As String
-        Dim ProgFiles As String
         Dim Reply As String
         Dim Lang As String
 
@@ -77,9 +76,8 @@ Partial Public Class ComputerList
         ' Setup only proceeds from the expected install folder; otherwise "$" in the message is
         ' replaced by the actual path and the program closes.
         If Application.StartupPath <> StrProgramFilesPath & "\Student-Screen-Monitor_Teacher" Then
-            ProgFiles = Application.StartupPath
             Instring = GetText(90)
-            Instring = Instring.Replace("$", ProgFiles)
+            Instring = Instring.Replace("$", Application.StartupPath)
             ShowRequest(Instring, "", "", "", False, 0)
             Try
                 Close()
@@ -119,8 +117,7 @@ Partial Public Class ComputerList
                 SSMini.WriteString("Settings", "SP", "Done")
             End If
             ' Only a return of 1 lets setup continue; anything else stops the starter and quits.
-            Dim ret3 As Byte = CloseProgs()
-            If ret3 <> 1 Then
+            If CloseProgs() <> 1 Then
                 KillStarter()
                 Try
                     Close()
@@ -269,7 +266,6 @@ Partial Public Class ComputerList
                             Else
                                 Dim regDesktop As String = Nothing
                                 Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine
-                                reg = Microsoft.Win32.Registry.LocalMachine
                                 reg = reg.OpenSubKey("SOFTWARE\\Microsoft\\Windows\CurrentVersion\\Explorer\\Shell Folders")
                                 regDesktop = reg.GetValue("Common Desktop")
                                 reg.Close()
