@@ -21,7 +21,7 @@ Partial Public Class ComputerList
     Private Sub ButtonGetNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetNames.Click
         If BackgroundWorker1.IsBusy Then Exit Sub
         ListBox1.Items.Clear()
-        aList.Clear()
+        NetworkNames.Clear()
         Finished = False
         Counter = 0
         Label_search.Text = GetText(30)
@@ -38,7 +38,7 @@ Partial Public Class ComputerList
     ''' Of the names found only the computers ("\\NAME") are kept, without the backslashes.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        For Each Name As String In aList
+        For Each Name As String In NetworkNames
             If Name <> Nothing AndAlso Name.StartsWith("\\") AndAlso Name.IndexOf("\", 2) < 0 Then
                 If Not ListBox1.Items.Contains(Name.Substring(2)) Then ListBox1.Items.Add(Name.Substring(2))
             End If

@@ -237,10 +237,10 @@ Partial Public Class ComputerList
     ''' This ends every running instance of the starter process with that name.
     ''' </summary>
     Private Sub KillStarter()
-        Dim i As Process
-        Dim a() As Process = Process.GetProcessesByName("Student-Screen-Monitor_Teacher_Starter1")
-        For Each i In a
-            i.Kill()
+        Dim Starter As Process
+        Dim Starters() As Process = Process.GetProcessesByName("Student-Screen-Monitor_Teacher_Starter1")
+        For Each Starter In Starters
+            Starter.Kill()
         Next
     End Sub
     Private Sub ComputerList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -405,7 +405,7 @@ Partial Public Class ComputerList
         End Try
     End Sub
     ''' <summary>
-    ''' This adds every network resource name to aList and recurses into containers, reusing pNR as
+    ''' This adds every network resource name to NetworkNames and recurses into containers, reusing pNR as
     ''' the output structure.
     ''' </summary>
     Public Sub EnumerateServers(ByVal rScope As ResourceScope, _
@@ -434,7 +434,7 @@ Partial Public Class ComputerList
                 If errRet <> NO_ERROR Then Exit While
                 Marshal.PtrToStructure(iptrBuffer, pNR)
 
-                aList.Add(pNR.lpRemoteName)
+                NetworkNames.Add(pNR.lpRemoteName)
 
                 If ResourceUsage.RESOURCEUSAGE_CONTAINER = (pNR.dwUsage And ResourceUsage.RESOURCEUSAGE_CONTAINER) Then
 

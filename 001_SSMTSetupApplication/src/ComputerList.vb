@@ -116,7 +116,7 @@ Partial Public Class ComputerList
     ''' This is the normal end-of-enumeration result from WNetEnumResource, not a failure.
     ''' </summary>
     Public Const ERROR_NO_MORE_ITEMS As Integer = 259
-    Private aList As New System.Collections.ArrayList()
+    Private NetworkNames As New System.Collections.ArrayList()
 
     ''' <summary>
     ''' On success this returns NO_ERROR and writes the enumeration handle to lphEnum, which must
