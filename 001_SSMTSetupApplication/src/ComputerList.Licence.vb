@@ -355,7 +355,7 @@ Partial Public Class ComputerList
         If Me.Opacity = 0 Then
             Try
                 Me.Close()
-                [Application].Exit()
+                Application.Exit()
             Catch ex As Exception
             End Try
         Else
