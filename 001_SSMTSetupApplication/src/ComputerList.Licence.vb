@@ -456,8 +456,8 @@ Partial Public Class ComputerList
 
     Private Sub BackgroundWorker_Update_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_Update.DoWork
         Try
-            Dim ssmt As New IniFile(Application.StartupPath & "\update.ini")
-            Dim ReleaseNoIni As String = ssmt.GetString("Release", "CurrentNo", Nothing)
+            Dim UpdateIni As New IniFile(Application.StartupPath & "\update.ini")
+            Dim ReleaseNoIni As String = UpdateIni.GetString("Release", "CurrentNo", Nothing)
             Dim fromInternet As String = "http://www.branelio.example/update/SSMT/update.txt"
             Dim request As System.Net.HttpWebRequest = System.Net.WebRequest.Create(fromInternet)
             Dim response As System.Net.HttpWebResponse = request.GetResponse()
