@@ -32,14 +32,14 @@ Partial Public Class RecordingHelp
         ' WindowAbove is only moved when its process name contains rundll32; any failure to reach
         ' it is ignored so the rest of QuitHelp still runs.
         Try
-            Dim NP As Object = Volume_Setup.VolWindow.WindowAbove
+            Dim WindowAbove As Object = Volume_Setup.VolWindow.WindowAbove
             Dim X = ScaleUp(550, False)
             Dim Y = ScaleUp(400, True)
             Dim newlocation As New Point
             newlocation.X = X
             newlocation.Y = Y
-            If InStr(NP.Process.ToString, "rundll32") > 0 Then
-                NP.Location = newlocation
+            If InStr(WindowAbove.Process.ToString, "rundll32") > 0 Then
+                WindowAbove.Location = newlocation
             End If
         Catch ex As Exception
 
