@@ -33,11 +33,9 @@ Partial Public Class RecordingHelp
         ' it is ignored so the rest of QuitHelp still runs.
         Try
             Dim WindowAbove As Object = Volume_Setup.VolWindow.WindowAbove
-            Dim X = ScaleUp(550, False)
-            Dim Y = ScaleUp(400, True)
             Dim newlocation As New Point
-            newlocation.X = X
-            newlocation.Y = Y
+            newlocation.X = ScaleUp(550, False)
+            newlocation.Y = ScaleUp(400, True)
             If InStr(WindowAbove.Process.ToString, "rundll32") > 0 Then
                 WindowAbove.Location = newlocation
             End If
@@ -48,11 +46,9 @@ Partial Public Class RecordingHelp
         ' controls back.
         If Volume_Setup.Visible Then
             Volume_Setup.Button_Quit.Hide()
-            Dim X = ScaleUp(500, False)
-            Dim Y = ScaleUp(400, True)
             Dim newlocation As New Point
-            newlocation.X = X
-            newlocation.Y = Y
+            newlocation.X = ScaleUp(500, False)
+            newlocation.Y = ScaleUp(400, True)
             If Volume_Setup.VolWindow IsNot Nothing Then Volume_Setup.VolWindow.Location = newlocation
             Volume_Setup.ListBox_Mixers.Show()
             Volume_Setup.ListBox_DestLines.Show()
@@ -111,11 +107,9 @@ Partial Public Class RecordingHelp
         ' This restores the recording-device view of the volume window at a fixed scaled position,
         ' with focus on Examples.
         Me.WindowState = FormWindowState.Minimized
-        Dim X = ScaleUp(500, False)
-        Dim Y = ScaleUp(400, True)
         Dim newlocation As New Point
-        newlocation.X = X
-        newlocation.Y = Y
+        newlocation.X = ScaleUp(500, False)
+        newlocation.Y = ScaleUp(400, True)
         Volume_Setup.Button_Quit.Hide()
         If Volume_Setup.VolWindow IsNot Nothing Then Volume_Setup.VolWindow.Location = newlocation
         Volume_Setup.Label_RecordingInstructions.Show()

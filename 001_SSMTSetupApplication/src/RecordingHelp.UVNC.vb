@@ -12,11 +12,9 @@ Partial Public Class RecordingHelp
     Private Sub SetSecondWindow()
         Try
             Dim UVNCName As String = "uvnc_settings"
-            Dim LocationX As Integer = ScaleUp(5, False)
-            Dim LocationY As Integer = ScaleUp(5, True)
             Dim NewLocation As Point
-            NewLocation.X = LocationX
-            NewLocation.Y = LocationY
+            NewLocation.X = ScaleUp(5, False)
+            NewLocation.Y = ScaleUp(5, True)
 
 
             Dim sw As SystemWindow() = SystemWindow.AllToplevelWindows
@@ -73,11 +71,9 @@ Partial Public Class RecordingHelp
     Private Sub SetUVNCWindow2()
         Try
             Dim UVNCName As String = "uvnc_settings"
-            Dim LocationX As Integer = ScaleUp(5, False)
-            Dim LocationY As Integer = ScaleUp(5, True)
             Dim NewLocation As Point
-            NewLocation.X = LocationX
-            NewLocation.Y = LocationY
+            NewLocation.X = ScaleUp(5, False)
+            NewLocation.Y = ScaleUp(5, True)
 
 
             Dim sw As SystemWindow() = SystemWindow.AllToplevelWindows
