@@ -191,7 +191,7 @@ Public Class SetupTests
             Dim Plugin As String = New IniFile(Application.StartupPath & "\ultravnc.ini").GetString("admin", "DSMPlugin", "")
             Assert.NotEqual("", Plugin)
             Assert.Equal(Plugin, New IniFile(Application.StartupPath & "\SSM.ini").GetString("Settings", "EncryptionFile", Nothing))
-            ' Button_UVNC's check (its first answer) finds the key and the password that the wizard made in step.
+            ' Button_UVNC's check (its first answer) finds the key and the password that the wizard just made.
             Asked = SetupJobsTests.Answering(Sub() Run(Form, "Button_UVNC_Click", Nothing, EventArgs.Empty))
             Assert.Equal(Module1.GetText(92), Asked(0))
             Assert.StartsWith(Module1.GetVolText(131).Split("."c)(0).Trim, Asked(1))
