@@ -25,7 +25,6 @@ Partial Public Class ComputerList
     End Sub
     Private Sub ComputerList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Instring As String
-        Dim ProgFiles As String
         Dim Reply As String
         Dim Lang As String
 
@@ -77,9 +76,8 @@ Partial Public Class ComputerList
         ' Setup only proceeds from the expected install folder; otherwise "$" in the message is
         ' replaced by the actual path and the program closes.
         If Application.StartupPath <> StrProgramFilesPath & "\Student-Screen-Monitor_Teacher" Then
-            ProgFiles = Application.StartupPath
             Instring = GetText(90)
-            Instring = Instring.Replace("$", ProgFiles)
+            Instring = Instring.Replace("$", Application.StartupPath)
             ShowRequest(Instring, "", "", "", False, 0)
             Try
                 Close()
@@ -119,8 +117,7 @@ Partial Public Class ComputerList
                 SSMini.WriteString("Settings", "SP", "Done")
             End If
             ' Only a return of 1 lets setup continue; anything else stops the starter and quits.
-            Dim ret3 As Byte = CloseProgs()
-            If ret3 <> 1 Then
+            If CloseProgs() <> 1 Then
                 KillStarter()
                 Try
                     Close()
@@ -240,10 +237,10 @@ Partial Public Class ComputerList
     ''' This ends every running instance of the starter process with that name.
     ''' </summary>
     Private Sub KillStarter()
-        Dim i As Process
-        Dim a() As Process = Process.GetProcessesByName("Student-Screen-Monitor_Teacher_Starter1")
-        For Each i In a
-            i.Kill()
+        Dim Starter As Process
+        Dim Starters() As Process = Process.GetProcessesByName("Student-Screen-Monitor_Teacher_Starter1")
+        For Each Starter In Starters
+            Starter.Kill()
         Next
     End Sub
     Private Sub ComputerList_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -269,7 +266,6 @@ Partial Public Class ComputerList
                             Else
                                 Dim regDesktop As String = Nothing
                                 Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine
-                                reg = Microsoft.Win32.Registry.LocalMachine
                                 reg = reg.OpenSubKey("SOFTWARE\\Microsoft\\Windows\CurrentVersion\\Explorer\\Shell Folders")
                                 regDesktop = reg.GetValue("Common Desktop")
                                 reg.Close()
@@ -409,7 +405,7 @@ Partial Public Class ComputerList
         End Try
     End Sub
     ''' <summary>
-    ''' This adds every network resource name to aList and recurses into containers, reusing pNR as
+    ''' This adds every network resource name to NetworkNames and recurses into containers, reusing pNR as
     ''' the output structure.
     ''' </summary>
     Public Sub EnumerateServers(ByVal rScope As ResourceScope, _
@@ -438,7 +434,7 @@ Partial Public Class ComputerList
                 If errRet <> NO_ERROR Then Exit While
                 Marshal.PtrToStructure(iptrBuffer, pNR)
 
-                aList.Add(pNR.lpRemoteName)
+                NetworkNames.Add(pNR.lpRemoteName)
 
                 If ResourceUsage.RESOURCEUSAGE_CONTAINER = (pNR.dwUsage And ResourceUsage.RESOURCEUSAGE_CONTAINER) Then
 
