@@ -158,7 +158,7 @@ Partial Friend Class ControlCentre
 
     Public Sub StartClient()
 
-        If isaudio Then
+        If IsAudio Then
             Attempts += 1
             UpdateProgress(Attempts)
         End If
@@ -348,7 +348,7 @@ Partial Friend Class ControlCentre
         VideoStarted = False
 
         CallStarted = False
-        isaudio = True
+        IsAudio = True
         ButtonIntercom.Enabled = False
         ButtonMessage.Enabled = False
         ButtonCloseWindow.Enabled = False
@@ -393,7 +393,7 @@ Partial Friend Class ControlCentre
         End If
         ' After a close in separate mode, the next start is audio.
         If Separate Then
-            isaudio = True
+            IsAudio = True
         Else
             IsAudio = False
 
