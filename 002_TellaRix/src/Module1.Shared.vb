@@ -241,27 +241,27 @@ Partial Module Module1
 
             If ThirdButton = False Then
                 If Dialogue.Button1.Width > Dialogue.Button2.Width Then
-                    TOTAL = Dialogue.Button1.Width
-                    Dialogue.Button2.Width = TOTAL
+                    Total = Dialogue.Button1.Width
+                    Dialogue.Button2.Width = Total
                 Else
-                    TOTAL = Dialogue.Button2.Width
-                    Dialogue.Button1.Width = TOTAL
+                    Total = Dialogue.Button2.Width
+                    Dialogue.Button1.Width = Total
                 End If
             Else
                 ' A tie for the widest button matches no branch and leaves the widths as they are.
                 ' After ResetDialogue all three are 75 scaled, so equal captions stay equal.
                 If Dialogue.Button1.Width > Dialogue.Button2.Width And Dialogue.Button1.Width > Dialogue.Button3.Width Then
-                    TOTAL = Dialogue.Button1.Width
-                    Dialogue.Button2.Width = TOTAL
-                    Dialogue.Button3.Width = TOTAL
+                    Total = Dialogue.Button1.Width
+                    Dialogue.Button2.Width = Total
+                    Dialogue.Button3.Width = Total
                 ElseIf Dialogue.Button2.Width > Dialogue.Button1.Width And Dialogue.Button2.Width > Dialogue.Button3.Width Then
-                    TOTAL = Dialogue.Button2.Width
-                    Dialogue.Button1.Width = TOTAL
-                    Dialogue.Button3.Width = TOTAL
+                    Total = Dialogue.Button2.Width
+                    Dialogue.Button1.Width = Total
+                    Dialogue.Button3.Width = Total
                 ElseIf Dialogue.Button3.Width > Dialogue.Button1.Width And Dialogue.Button3.Width > Dialogue.Button2.Width Then
-                    TOTAL = Dialogue.Button3.Width
-                    Dialogue.Button1.Width = TOTAL
-                    Dialogue.Button2.Width = TOTAL
+                    Total = Dialogue.Button3.Width
+                    Dialogue.Button1.Width = Total
+                    Dialogue.Button2.Width = Total
                 End If
             End If
 
@@ -271,30 +271,30 @@ Partial Module Module1
 
             'CHECKS WHAT THE MAXIMUM WIDTH IS NEEDED FOR THE FIELD ABOVE THE BUTTONS TO DETERMIN THE APROPRIATE WIDTH
             If text3 <> Nothing Then
-                TOTAL = Dialogue.Button1.Left
-                WINNAAR = Dialogue.Button3.Bounds.Right
+                Total = Dialogue.Button1.Left
+                Winnaar = Dialogue.Button3.Bounds.Right
             ElseIf text2 <> Nothing Then
-                TOTAL = Dialogue.Button1.Left
-                WINNAAR = Dialogue.Button2.Bounds.Right
+                Total = Dialogue.Button1.Left
+                Winnaar = Dialogue.Button2.Bounds.Right
             Else
-                TOTAL = Dialogue.Button1.Left
-                WINNAAR = Dialogue.Button1.Bounds.Right
+                Total = Dialogue.Button1.Left
+                Winnaar = Dialogue.Button1.Bounds.Right
             End If
 
             ' This is the span from the left of Button1 to the right of the last visible button,
             ' plus a 30 margin.
-            Dialogue.Width = (WINNAAR - TOTAL) + ScaleUp(30, False)
+            Dialogue.Width = (Winnaar - Total) + ScaleUp(30, False)
 
             If Dialogue.Width < (Dialogue.Label1.Width + 30) Then Dialogue.Width = Dialogue.Label1.Width + ScaleUp(30, False)
 
-            MINWIDTH = WINNAAR - TOTAL
+            MinWidth = Winnaar - Total
             ' This centres the button row, for example with a width of 300 and a row of 255: 150 -
             ' 128 = 22. The Integer assignment rounds 127.5 to the even 128.
-            RANGE = Dialogue.Width / 2
-            TOTAL = MINWIDTH / 2
-            RANGE -= TOTAL
+            Range = Dialogue.Width / 2
+            Total = MinWidth / 2
+            Range -= Total
 
-            Dialogue.Button1.Left = RANGE
+            Dialogue.Button1.Left = Range
             Dialogue.Button2.Left = Dialogue.Button1.Bounds.Right + ScaleUp(15, False)
             Dialogue.Button3.Left = Dialogue.Button2.Bounds.Right + ScaleUp(15, False)
             Dialogue.Label1.Left = (Dialogue.Width - Dialogue.Label1.Width) / 2
