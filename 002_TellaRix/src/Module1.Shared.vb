@@ -187,7 +187,6 @@ Partial Module Module1
         Dim ThirdButton As Boolean
         Dim MaxTextBoxSize As Point
         Dim MinWidth As Integer
-        Dim TextTemp As String
 
         ' 1 places the dialog near the top-left and not topmost, 2 centres it topmost, and any
         ' other value centres it not topmost.
@@ -318,18 +317,15 @@ Partial Module Module1
             ' callers must compare against the exact text they passed in. OK maps to Button1, Yes
             ' to Button2 and No to Button3.
             If Dialogue.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                TextTemp = Dialogue.Button1.Text
-                ShowRequest = CStr(TextTemp)
+                ShowRequest = Dialogue.Button1.Text
 
             ElseIf Dialogue.DialogResult = System.Windows.Forms.DialogResult.Yes Then
 
-                TextTemp = Dialogue.Button2.Text
-                ShowRequest = CStr(TextTemp)
+                ShowRequest = Dialogue.Button2.Text
 
             ElseIf Dialogue.DialogResult = System.Windows.Forms.DialogResult.No Then
 
-                TextTemp = Dialogue.Button3.Text
-                ShowRequest = CStr(TextTemp)
+                ShowRequest = Dialogue.Button3.Text
 
             Else
                 ShowRequest = "Cancel"
