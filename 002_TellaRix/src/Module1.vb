@@ -92,9 +92,7 @@ Module Module1
     ''' </summary>
     Function ScreenResolutionX() As String
 
-        Dim Max As Integer = Screen.PrimaryScreen.Bounds.Width
-
-        Return Max
+        Return Screen.PrimaryScreen.Bounds.Width
 
     End Function
 
@@ -103,9 +101,7 @@ Module Module1
     ''' </summary>
     Function ScreenResolutionY() As String
 
-        Dim Max As Integer = Screen.PrimaryScreen.Bounds.Height
-
-        Return Max
+        Return Screen.PrimaryScreen.Bounds.Height
 
     End Function
 
