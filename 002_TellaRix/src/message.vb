@@ -146,7 +146,7 @@ Public Class message
         Dim NewMessage = TextMessage.Text
         Dim DialogText As String
         Dim DP As String
-        Dim Response As String = GetText(83)
+        Dim Teacher As String = GetText(83)
 
         If DefaultLanguage = "FRANÇAIS" Then DP = " : " Else DP = ": "
 
@@ -167,9 +167,9 @@ Public Class message
             ' Adds to textconversation
             DialogText = TextConversation.Text
             If DialogText = Nothing Then
-                TextConversation.Text = Response & DP & NewMessage.Trim()
+                TextConversation.Text = Teacher & DP & NewMessage.Trim()
             Else
-                TextConversation.Text = TextConversation.Text & vbCrLf & Response & DP & NewMessage.Trim()
+                TextConversation.Text = TextConversation.Text & vbCrLf & Teacher & DP & NewMessage.Trim()
             End If
             TextMessage.Focus()
         End If
