@@ -558,14 +558,14 @@ Partial Class ControlCentre
                 strIPAddr = addr(i).ToString
 
                 'If strIPAddr contains a :, then that is an IPv6 address
-                Dim semicolonIndex As Integer = strIPAddr.IndexOf(":")
+                Dim colonIndex As Integer = strIPAddr.IndexOf(":")
 
-                If semicolonIndex = -1 Then
+                If colonIndex = -1 Then
                     'It's IPv4... Return it
                     Exit Do
                 End If
 
-                Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+                i += 1
             Loop
         Catch ex As Exception
             'If an exception is thrown, then the host's name is invalid. Return "" back..
