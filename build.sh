@@ -10,7 +10,7 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 2
 fi
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-parts="003_GarnoLix 004_LinkMonitor 002_TellaRix 001_SSMTSetupApplication"
+parts="GarnoLix LinkMonitor TellaRix SSMTSetupApplication"
 status=0 passed=0 failed=0
 for part in $parts; do
   for proj in "$part"/src/*.??proj "$part"/test/*.??proj; do

@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 Imports System.IO
 Imports System.Security.Cryptography
 
-' The members that the setup program (001) and the control centre share; 001 compiles this file too.
+' The members that the setup program and the control centre share; the setup program compiles this file too.
 Partial Module Module1
 
     Public Function ScaleUp(ByVal Dimension As Integer, ByVal IsHeight As Boolean) As Integer

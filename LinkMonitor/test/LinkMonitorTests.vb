@@ -1,6 +1,6 @@
 Imports Xunit
 
-' 002 reports its progress to Link_Monitor through MyText as "message;count"; TimerUpdate shows it.
+' The control centre reports its progress to Link_Monitor through MyText as "message;count"; TimerUpdate shows it.
 Public Class LinkMonitorTests
 
     Private Shared Function Find(ByVal form As Form, ByVal name As String) As Label
