@@ -376,7 +376,7 @@ Partial Module Module1
 
         Dim ss As String = ""
         Dim fs As FileStream
-        Dim sw As StreamReader
+        Dim sr As StreamReader
         Dim Decoded As Encoding
 
         Try
@@ -386,11 +386,11 @@ Partial Module Module1
             ' Only IOException, which covers missing files and folders, gives Nothing. Other
             ' exceptions, such as access denied, reach the caller.
             fs = New FileStream(FileName, FileMode.Open, FileAccess.Read)
-            sw = New StreamReader(fs, Decoded)
-            ss = sw.ReadToEnd()
+            sr = New StreamReader(fs, Decoded)
+            ss = sr.ReadToEnd()
 
             fs.Close()
-            sw.Close()
+            sr.Close()
 
             ReadThisFile = ss
 
