@@ -58,38 +58,12 @@ Partial Class ControlCentre
         ' In VB a String equals Nothing when it is empty too, so with no computer selected nothing
         ' is written.
         If ComputerName = Nothing Then Exit Sub
-        Dim LineToWrite As String
-        Dim FileToWrite As StreamWriter
-        Dim Finished As Boolean
-        Dim MDCcommand As String
         Dim TheCmd As String
 
         If Vpause = True Then TheCmd = "pause" Else TheCmd = "restart"
         ' MDCrep is joined without a separator, so it must end in a backslash; e.g. ComputerName
         ' "PC01" with Vpause True gives MDCrep & "machines\PC01\pause.ini".
-        MDCcommand = MDCrep & "machines\" & ComputerName & "\" & TheCmd & ".ini"
-        LineToWrite = ""
-        Finished = False
-        ' Returns once the file exists, or at once when the folder is missing or unwritable. Other
-        ' write errors are ignored and retried every 100 ms.
-        While Finished = False
-            Try
-                FileToWrite = New StreamWriter(MDCcommand)
-                FileToWrite.Write(LineToWrite)
-                FileToWrite.Close()
-            Catch ex As DirectoryNotFoundException
-                Exit Sub
-            Catch ex As UnauthorizedAccessException
-                Exit Sub
-            Catch ex As Exception
-            End Try
-            If File.Exists(MDCcommand) Then
-                Finished = True
-            Else
-                Finished = False
-                Sleep(100)
-            End If
-        End While
+        InstructionFile(TheCmd, MDCrep & "machines\")
 
     End Sub
 #End Region
